@@ -523,7 +523,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub NotifyIcon1_Click1(sender As Object, e As MouseEventArgs)
+    Private Sub NotifyIcon1_Click2(sender As Object, e As MouseEventArgs) Handles NotifyIcon1.Click
 
         On Error Resume Next
         Dim SA As Boolean
