@@ -180,6 +180,9 @@ Public Class BCconf
             Location = CurPos
         End If
     End Sub
+    Private Sub Ueberschrift_MouseDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        mouseOffset = New Point(-e.X - Ueberschrift.Left, -e.Y - Ueberschrift.Top)
+    End Sub
     Private Sub Eraser()
 
         ' Runs backwards because RemoveAt shifts later indices. Any Button whose name contains
@@ -218,8 +221,8 @@ Public Class BCconf
     Private Sub DemoAkt()
         ' ";" is the field separator in the key files, so it is replaced with ",". Setting the
         ' same text again raises no second change.
-        Longname.Text = Replace(Longname.Text, ";", ",")
-        Number.Text = Replace(Number.Text, ";", ",")
+        Longname.Text = Longname.Text.Replace(";", ",")
+        Number.Text = Number.Text.Replace(";", ",")
         EZeile = fLine.Text
         ZZeile = Sline.Text
         FLineForm()

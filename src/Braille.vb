@@ -17,4 +17,8 @@ Public Class Braille
             Me.Location = pt
         End If
     End Sub
+
+    Private Sub Braille_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        BramouseOffset = New Point(-e.X, -e.Y)
+    End Sub
 End Class

@@ -305,6 +305,10 @@ Partial Public Class DashBoard
 
     End Sub
 
+    Private Sub InnoUeberschrift_MouseDown(sender As Object, e As MouseEventArgs) Handles InnoUeberschrift.MouseDown
+        mouseOffset = New Point(-e.X - InnoUeberschrift.Left, -e.Y - InnoUeberschrift.Top)
+    End Sub
+
     Private Sub InnoUeberschrift_MouseMove(sender As Object, e As MouseEventArgs) Handles InnoUeberschrift.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Dim ms As Point = Control.MousePosition

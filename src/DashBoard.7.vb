@@ -800,5 +800,23 @@ Partial Public Class DashBoard
 
     End Sub
 
+    '' Alloc Felder: eine Zeile je Balken in die Werteliste neben dem Diagramm (flag: CBval1 mit Anrufen, beantwortet, verloren; sonst CBval2 mit dem Wert des Jobs)
+    Sub ItemDef(ByVal xy As Integer, ByVal v As Integer, ByVal x As Integer, ByVal maxArry As Integer, ByVal flag As Boolean)
+        Dim Zeit As String
+        Dim Wert As Double = Form1.Quarterfeld(x + v, maxArry)
+        If Monat Then
+            Zeit = v.ToString("00") & "/" & Fmonat.Text
+        ElseIf Woche Then
+            Zeit = If(v <= 7, WeekdayName(v, True, FirstDayOfWeek.Monday), "")     ' Balken 8 bleibt leer
+        Else
+            Zeit = ((x + v) \ 4).ToString("00") & ":" & (((x + v) Mod 4) * 15).ToString("00")     ' Zeile = Stunde * 4 + Viertel
+        End If
+        If flag Then
+            CBval1.Items.Add(Zeit.PadRight(7) & Wert.ToString.PadLeft(6) & (Wert - Form1.Quarterfeld(x + v, maxArry + 1)).ToString.PadLeft(6) & Form1.Quarterfeld(x + v, maxArry + 1).ToString.PadLeft(6))
+        Else
+            If SekMin = False And (maxArry = 8 Or maxArry = 11 Or maxArry = 12 Or maxArry = 18) Then Wert = Wert / 60
+            CBval2.Items.Add(Zeit.PadRight(7) & Wert.ToString("0.##").PadLeft(8))
+        End If
+    End Sub
 
 End Class

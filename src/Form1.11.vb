@@ -186,13 +186,13 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Lab_CBR1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Lab_CBR1.Click
+    Private Sub Lab_CBR1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Lab_CBR1.Click, Lab_CBR2.Click, Lab_CBR3.Click, Lab_CBR4.Click
         Try
             If MyNoteNumber.Text = "" Then Exit Sub
-            ' The Tag is used as a folder prefix and must end with a separator. Tag "D:\cb\" and
+            ' The Tag of the clicked label is used as a folder prefix and must end with a separator. Tag "D:\cb\" and
             ' number 4711 give "D:\cb\iQM_far_IVR4711" with no extension. Append mode means
             ' repeated clicks add lines.
-            FileOpen(13, Lab_CBR1.Tag + "iQM_far_IVR" + MyNoteNumber.Text, OpenMode.Append)
+            FileOpen(13, sender.Tag + "iQM_far_IVR" + MyNoteNumber.Text, OpenMode.Append)
             ' Each line is "CN;note", the same layout as the server message without "05" and the
             ' number.
             PrintLine(13, Konfig.CN.Text & ";" & NoteText.Text)

@@ -447,6 +447,8 @@ Partial Public Class Form1
         End With
     End Sub
     Private Sub KebTimer_Tick(sender As Object, e As EventArgs) Handles KebTimer.Tick
+        ' Off Windows (Mono) user32 has no GetAsyncKeyState: the key poll is then skipped.
+        On Error Resume Next
         If T2S Then PlayText3()
         If PCKeyB Then
             If Me.ContainsFocus Or RRliste.ContainsFocus Or Agenten.ContainsFocus Or WQview.ContainsFocus Or SWQQview.ContainsFocus Then

@@ -208,11 +208,11 @@ Partial Public Class Form1
     Sub WarteCF()
 
         Try
-            Dim t As Double = Timer
+            Dim t As Double = DateAndTime.Timer
 
             Do
                 Application.DoEvents()
-            Loop Until Val(Timer) - Val(t) > 1 Or Val(Timer) < Val(t)
+            Loop Until Val(DateAndTime.Timer) - Val(t) > 1 Or Val(DateAndTime.Timer) < Val(t)
 
         Catch ex As Exception
         End Try
@@ -495,7 +495,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Label3_Click(sender As Object, e As EventArgs)
+    Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Label3.Click
 
         FormFollow()
 

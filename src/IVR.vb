@@ -57,6 +57,10 @@ Public Class IVR
         End If
     End Sub
 
+    Private Sub Ueberschrift_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        mouseOffset = New Point(-e.X, -e.Y)
+    End Sub
+
     Private Sub IVRget_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Retour()
         Form1.SendToServer("610" + Satz.Text + IVRname.Text + ";" + Replace(IVRnote.Text, vbLf, "%10"))

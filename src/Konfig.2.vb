@@ -45,7 +45,7 @@ Partial Public Class Konfig
 
     End Sub
 
-    Private Sub Konfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Konfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Location = New Point(Form1.Location.X, Form1.Location.Y)
     End Sub
 
@@ -130,7 +130,7 @@ Partial Public Class Konfig
         If Password.PasswordChar = "*" Then Password.PasswordChar = Chr(0) Else Password.PasswordChar = "*"
     End Sub
 
-    Private Sub ButmyPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButmyPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButmyPath.Click
         Dim BFB As New FolderBrowserDialog()
 
         BFB.RootFolder = System.Environment.SpecialFolder.Desktop
@@ -141,7 +141,7 @@ Partial Public Class Konfig
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim BFB As New FolderBrowserDialog()
 
         BFB.RootFolder = System.Environment.SpecialFolder.Desktop
@@ -153,7 +153,7 @@ Partial Public Class Konfig
         End If
     End Sub
 
-    Private Sub Konfig_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Konfig_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         ' While hidden, Form1's settings button shows its inactive image.
         If Not Me.Visible Then Form1.GoKonfig.BackgroundImage = My.Resources.einstellungen_inaktiv
     End Sub

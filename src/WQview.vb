@@ -36,6 +36,9 @@ Public Class WQview
         Me.ShowInTaskbar = False
 
     End Sub
+    Private Sub LQueue_MouseDown(sender As Object, e As MouseEventArgs) Handles LQueue.MouseDown
+        mouseOffset = New Point(-e.X - LQueue.Left, -e.Y - LQueue.Top)
+    End Sub
     Private Sub LQueue_MouseMove(sender As Object, e As MouseEventArgs) Handles LQueue.MouseMove
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             Dim tmpPoint As Point = MousePosition

@@ -2,7 +2,7 @@ Imports System.Runtime.CompilerServices
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' Test helper: every test works in one fresh data folder, on the program's own default forms.
-Public Module Ui
+Friend Module Ui
     Private ordner As String
 
     ' The program's default instances, as its own code reaches them (Form1., Konfig. ...).

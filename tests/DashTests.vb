@@ -1,0 +1,153 @@
+' The dashboard against the stand-in queue server: live figures, statistics of a day, week and
+' month, the statistics mail, the supervisor view and the admin tab. The program runs as
+' "Agent Smith" (ext 201, in Sales and Support of example-data.txt) with a British date format.
+Public Class DashTests
+    Implements IDisposable
+
+    Private ReadOnly s As New Server()
+    Private ReadOnly kultur As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+    Private ReadOnly ordner As String = Path.Combine(Path.GetTempPath(), "telbeZa-srv-" & s.Port) & Path.DirectorySeparatorChar
+
+    Private Function Start(Optional dash As String = "") As telbeZa.DashBoard
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Dim p = Ui.NeuerOrdner()
+        File.WriteAllText(p & "telbeZas_Setup.xml", "<Setup><Comunications CN=""Agent Smith"" ServerTCPIP=""127.0.0.1"" ServerPort=""" & s.Port &
+            """ /><Aktivity /><Layout /><Dashboard " & dash & " ShowAgentView=""ON"" Dashboard=""ON"" ShowStat=""ON"" MailStat=""ON"" DashCalls=""2"" /></Setup>")
+        Ui.F.Form1 = Nothing
+        Ui.F.Konfig = Nothing
+        Ui.F.DashBoard = Nothing
+        Ui.F.Agenten = Nothing
+        Ui.F.Form1.Show()
+        Assert.True(Ui.Warte(Function() Ui.F.Form1.ANameisInList))
+        ' a week or a month is fetched one day per AkTimer tick: faster here
+        Ui.F.Form1.AkTimer.Interval = 200
+        Ui.F.DashBoard.Jobtimer.Interval = 50
+        Return Ui.F.DashBoard
+    End Function
+
+    ' Waits until the statistics request went out and its answer is drawn.
+    Private Shared Function Geladen(d As telbeZa.DashBoard, gesamt As String) As Boolean
+        Return Ui.Warte(Function() d.OUTmessage.Text = "" And Not Ui.F.Form1.LinkBusy And Not d.ProgBar.Visible And d.PB1Gesp.Text = gesamt, 15000)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.F.Form1 = Nothing
+        Ui.F.DashBoard = Nothing
+        s.Dispose()
+        Threading.Thread.CurrentThread.CurrentCulture = kultur
+    End Sub
+
+    <Fact>
+    Public Sub Live_Werte_folgen_den_Anrufen()
+        Dim d = Start()
+        s.Tippe("call Sales 0301111111")
+        s.Tippe("call Sales 0302222222")
+        s.Tippe("call Sales 0303333333")
+        Assert.True(Ui.Warte(Function() d.DCAca.Text = "3" And d.DCAPB.Value = 2 And d.DCAthov.Visible))
+        Assert.Equal("2", d.AgLog.Text)
+        Assert.Equal("4", d.DAGmax.Text)
+        Assert.Equal("2", d.DAGl.Text)
+        s.Tippe("answer 201")
+        Assert.True(Ui.Warte(Function() d.DCAca.Text = "2" And d.DAGp.Text = "1" And d.DAGca.Text = "1" And Not d.DCAthov.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub Statistik_heute_je_Viertelstunde_mit_Jobknopf()
+        Dim d = Start()
+        s.Tippe("call Sales 0301111111")
+        s.Tippe("call Sales 0302222222")
+        s.Tippe("answer 201")
+        s.Tippe("transfer 201 0800123")
+        s.Tippe("hangup 0302222222")
+        Assert.True(Ui.Warte(Function() d.Jobtimer.Enabled And d.OUTmessage.Text = "" And Not Ui.F.Form1.LinkBusy))
+        d.Statistics.PerformClick()
+        Assert.True(Geladen(d, "2"))
+        Assert.Equal("1", d.PB1missed.Text)
+        Assert.Equal("50%", d.PB1beP.Text)
+        d.Job2.PerformClick()
+        Assert.Equal(d.Job2.Tag, d.Tab2Beschr.Text)
+        Assert.Equal("1", d.xDurchschn.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Statistik_Tag_Woche_Monat_mit_Stunden_und_ohne_Wochenende()
+        ' Monday 04/03/2024 (one quarter at 20:00 outside 08-17) and Saturday 09/03/2024
+        File.WriteAllText(ordner & "04_2024_03.csv", "50240304;1;10;00;10;2;8;0;300;3;1;60;30;0;2;0;40" & vbCrLf & "50240304;1;20;00;5;1;4;0;0;1;0;0;0;0;0;0;0" & vbCrLf)
+        File.WriteAllText(ordner & "09_2024_03.csv", "50240309;6;11;00;7;0;7;0;70;2;0;20;10;0;0;0;0" & vbCrLf)
+        Dim d = Start()
+        Assert.True(Ui.Warte(Function() d.Jobtimer.Enabled And d.OUTmessage.Text = "" And Not Ui.F.Form1.LinkBusy))
+        d.Statistics.PerformClick()
+        Assert.True(Geladen(d, "0"))
+        d.Von.Text = "08"
+        d.BisH.Text = "17"
+        d.Ftag.Text = "04"
+        d.Fmonat.Text = "03"
+        d.Fjahr.Text = "2024"
+        d.LoadDay.PerformClick()
+        Assert.True(Geladen(d, "10"))
+        d.ButWeek.PerformClick()
+        Assert.True(Geladen(d, "17"))
+        Assert.Equal("04/03/2024 - 10/03/2024 08:00-17:00", d.Header.Text)
+        d.NOwe.Checked = True
+        d.ButWeek.PerformClick()
+        Assert.True(Geladen(d, "10"))
+        d.ButMonth.PerformClick()
+        Assert.True(Geladen(d, "10"))
+        Assert.Equal(31, d.CBval1.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Mailknopf_legt_Statistikmail_in_den_Ausgang()
+        Dim d = Start()
+        s.Tippe("call Sales 0301111111")
+        s.Tippe("hangup 0301111111")
+        Assert.True(Ui.Warte(Function() d.Jobtimer.Enabled And d.OUTmessage.Text = "" And Not Ui.F.Form1.LinkBusy))
+        d.Statistics.PerformClick()
+        Assert.True(Geladen(d, "1"))
+        d.myMail.PerformClick()
+        Assert.True(Ui.Warte(Function() File.Exists(ordner & "outbox.txt") AndAlso d.Mainlog.Items.Count > 0))
+        Dim mail = File.ReadAllText(ordner & "outbox.txt")
+        Assert.Contains("From: Agent Smith", mail)
+        Assert.Contains(d.Label51.Text & " 1 (100%)", mail)
+        ' Sunday's weekly mail (Mitternacht_Tick): sent at once and again when the week is drawn
+        Ui.F.Form1.eStatSend = True
+        d.WochenMail()
+        Assert.True(Ui.Warte(Function() Split(File.ReadAllText(ordner & "outbox.txt"), "From: ").Length = 4, 15000))
+        Assert.Contains(d.Header.Text, File.ReadAllText(ordner & "outbox.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub Supervisor_sieht_die_Agenten_jeder_Warteschlange()
+        Dim d = Start("SupVis=""ON""")
+        Assert.True(Ui.Warte(Function() d.SuV0ag.Items.Count = 2 And d.SuV1ag.Items.Count = 2))
+        Assert.Equal("Support", d.SuL1lab.Text)
+        Assert.Equal(0, d.SuV2ag.Items.Count)
+        s.Tippe("call Support 0301111111")
+        Assert.True(Ui.Warte(Function() d.SuL1cw.Text = "1" And d.SuP1bar.Value = 1))
+        d.SuV1ag.Items(1).Selected = True
+        Assert.Equal("203", d.Nst1.Text)
+        Assert.StartsWith("lunch", d.Pstat1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Admin_Knoepfe_aendern_den_Server_und_zeigen_die_Antwort()
+        Dim d = Start()
+        d.GoKonfig.PerformClick()
+        Ui.F.Konfig.iQM_Server.Checked = True
+        Ui.F.Konfig.CAS.PerformClick()
+        d.Hide()
+        d.Show()
+        Assert.True(Ui.F.Form1.iQM_Admin And d.Visible)
+        d.TabControl1.SelectedTab = d.Server1
+        d.Achtung.PerformClick()
+        Assert.True(Ui.Warte(Function() d.UPTd.Text = "0000" And d.UPTs.Text <> "--" And d.RepFehler.Text = "0"))
+        d.THWWSet.Text = "30"
+        d.THWarm.PerformClick()
+        Assert.Equal("wait", d.THWarm.Text)
+        Assert.True(Ui.Warte(Function() d.LTHWWSet.Text = "30" And d.THWarm.Text = "Time"))
+        d.TabControl1.SelectedTab = d.TabPage2
+        d.Server_ResetButt2.PerformClick()
+        Assert.Equal("-------", d.AH02TC.Text)
+        Assert.True(Ui.Warte(Function() d.AH02TC.Text = "0" And d.Mainlog.Items.Contains("statistics reset by Agent Smith")))
+    End Sub
+End Class

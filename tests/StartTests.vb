@@ -1,0 +1,116 @@
+' The program's start (Form1.Load), its settings, notes, speed-dial keys and windows, run through
+' its own forms as a user reaches them.
+Public Class StartTests
+
+    ' A (re)start of the program: its windows are new, and the main window is shown as
+    ' My.Application shows it (Load runs).
+    Private Shared Function Neustart() As telbeZa.Form1
+        Ui.F.Form1 = Nothing
+        Ui.F.Konfig = Nothing
+        Ui.F.BCconf = Nothing
+        Ui.F.Form1.Show()
+        Ui.Pump(200)
+        Return Ui.F.Form1
+    End Function
+
+    ' A click on an item of the main window's menu (GoKonfig), in the order a real click has:
+    ' the menu's ItemClicked, then CheckOnClick turns the item's tick.
+    Private Shared Sub Menue(name As String)
+        Dim m = Ui.F.Form1.ConMS1, i As ToolStripMenuItem = m.Items(name)
+        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m, {New ToolStripItemClickedEventArgs(i)})
+        If i.CheckOnClick Then i.Checked = Not i.Checked
+        Ui.Pump(100)
+    End Sub
+
+    <Fact>
+    Public Sub Einstellungen_aus_Konfig_sind_nach_Neustart_da()
+        Ui.NeuerOrdner()
+        Neustart()
+        With Ui.F.Konfig
+            .CN.Text = "Agent 7"
+            .iSSPort.Text = "8123"
+            .NoteLab.Checked = True
+            .CAS.PerformClick()
+        End With
+        Assert.False(Ui.F.Konfig.Visible)
+        Dim f = Neustart()
+        Assert.Equal("Agent 7", Ui.F.Konfig.CN.Text)
+        Assert.Equal("8123", Ui.F.Konfig.iSSPort.Text)
+        Assert.True(Ui.F.Konfig.NoteLab.Checked)
+        Assert.True(f.myNotesON)
+    End Sub
+
+    <Fact>
+    Public Sub Erster_Start_oeffnet_nur_Einstellungen_zweiter_Start_die_gespeicherte_Lage()
+        Dim p = Ui.NeuerOrdner()
+        Dim f = Neustart()
+        Assert.True(f.Visible)
+        Assert.Equal(p, telbeZa.Form1.Pfad)
+        Assert.True(File.Exists(p & "telbeZas_Setup.xml"))
+        Assert.True(f.NurSetup And Ui.F.Konfig.Visible)
+        Ui.F.Konfig.Button1.PerformClick()
+        f.Location = New Drawing.Point(123, 45)
+        f.Close()
+        f = Neustart()
+        Assert.True(f.Visible)
+        Assert.False(f.NurSetup Or Ui.F.Konfig.Visible)
+        Assert.Equal(New Drawing.Point(123, 45), f.Location)
+        Assert.Equal("8000", Ui.F.Konfig.iSSPort.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Notiz_wird_gespeichert_und_gelesen()
+        Ui.NeuerOrdner()
+        Dim f = Neustart()
+        f.Shownote()
+        f.MyNoteNumber.Text = "030 1234"
+        f.NoteText.Text = "ruft zurueck"
+        f.NoteSave.PerformClick()
+        Assert.True(File.Exists(f.NotePath & "0301234.txt"))
+        Assert.Equal("", f.NoteText.Text)
+        f.NoteBox.SelectedItem = "0301234"
+        f.ReadNote()
+        Assert.Equal("ruft zurueck", f.NoteText.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Kurzwahltaste_wird_angelegt_gespeichert_und_wieder_gezeigt()
+        Dim p = Ui.NeuerOrdner()
+        Dim f = Neustart()
+        Ui.F.Konfig.CN.Text = "Agent 7"
+        Ui.F.Konfig.SpeedPath.Text = p
+        Menue("Speed")
+        With Ui.F.BCconf
+            Assert.True(.Visible)
+            .GoKonfig.PerformClick()
+            .Longname.Text = "Zentrale"
+            .fLine.Text = "zen"
+            .Number.Text = "0301234"
+            .AddItemBut.PerformClick()
+            .GoKonfig.PerformClick()
+        End With
+        Assert.Contains("1;Zentrale;zen;;0301234;;;;Agent 7", File.ReadAllText(p & "telbeZa_SD_Agent 7.txt"))
+        Menue("Speed")
+        Assert.False(Ui.F.BCconf.Visible)
+        Ui.F.BCconf = Nothing
+        Menue("Speed")
+        Dim taste = Ui.F.BCconf.Controls("ZT1")
+        Assert.Equal("ZEN", taste.Text)
+        Assert.Equal("0301234", taste.Tag)
+    End Sub
+
+    <Fact>
+    Public Sub Fenster_oeffnen_und_schliessen_ueber_das_Menue()
+        Ui.NeuerOrdner()
+        Dim f = Neustart()
+        Ui.F.Konfig.Button1.PerformClick()
+        Dim namen = {"WQ", "LostCalls", "Agents", "miBraille", "Dash", "miIVR", "Speed", "Setup"}
+        Dim fenster As Form() = {Ui.F.WQview, Ui.F.RRliste, Ui.F.Agenten, Ui.F.Braille, Ui.F.DashBoard, Ui.F.IVR, Ui.F.BCconf, Ui.F.Konfig}
+        For i = 0 To namen.Length - 1
+            Menue(namen(i))
+            Assert.True(fenster(i).Visible, namen(i) & " offen")
+            If namen(i) = "Setup" Then Ui.F.Konfig.Button1.PerformClick() Else Menue(namen(i))
+            Assert.False(fenster(i).Visible, namen(i) & " zu")
+        Next
+    End Sub
+End Class
