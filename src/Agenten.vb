@@ -139,7 +139,7 @@ On Error Resume Next    'fehlerausgang doubleclick mause bei leeren zeilen
 
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         ' Off Windows (Mono) user32 has no GetAsyncKeyState: the key poll is then skipped.
-        On Error Resume Next
+        Try
         ' Keys are only forwarded while this window or a child has focus; the timer polls every 10
         ' ms.
         If Form1.KebTimer.Enabled = True AndAlso Form1.PCKeyB = True AndAlso Me.ContainsFocus = True Then
@@ -152,6 +152,8 @@ On Error Resume Next    'fehlerausgang doubleclick mause bei leeren zeilen
                 Form1.SendToServer("74KB27" & Konfig.CN.Text) 'KeyBoard request from 
             End If
         End If
+        Catch ex As EntryPointNotFoundException
+        End Try
 
     End Sub
 

@@ -56,6 +56,7 @@ Partial Public Class DashBoard
                     StandbyActive.Visible = f(3) = "1"
                     StandbyLabel.Visible = f(3) = "1"
                     RepFehler.Text = f(4)
+                    Achtung.Visible = Val(f(4)) > 0
                     Startup.Text = f(5)
                 Case "40THLD"
                     LTHWWSet.Text = f(0) : LTHWAset.Text = f(1) : LTHWCSet.Text = f(2)

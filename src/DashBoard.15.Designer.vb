@@ -66,8 +66,7 @@ Partial Class DashBoard
         '
         'DashBoard
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(817, 595)
         Me.Controls.Add(Me.ExitBut)
         Me.Controls.Add(Me.GoKonfig)

@@ -447,9 +447,9 @@ Partial Public Class Form1
         End With
     End Sub
     Private Sub KebTimer_Tick(sender As Object, e As EventArgs) Handles KebTimer.Tick
-        ' Off Windows (Mono) user32 has no GetAsyncKeyState: the key poll is then skipped.
-        On Error Resume Next
         If T2S Then PlayText3()
+        ' Off Windows (Mono) user32 has no GetAsyncKeyState: the key poll is then skipped.
+        Try
         If PCKeyB Then
             If Me.ContainsFocus Or RRliste.ContainsFocus Or Agenten.ContainsFocus Or WQview.ContainsFocus Or SWQQview.ContainsFocus Then
                 ' Virtual keys 08 (Backspace) and 1B (Escape) are reported only while one of the
@@ -466,6 +466,8 @@ Partial Public Class Form1
                 End If
             End If
         End If
+        Catch ex As EntryPointNotFoundException
+        End Try
     End Sub
     Public Sub MS1_WQ()
 

@@ -1,16 +1,16 @@
-' The dashboard window: opened from the main window's menu, and its statistics value lists.
+' The dashboard window: switched on in the settings, and its statistics value lists.
 Public Class DashDesignerTests
 
     <Fact>
-    Public Sub Dash_Menue_oeffnet_das_Dashboard_mit_seinen_Reitern()
+    Public Sub Dashboard_ON_in_Konfig_zeigt_das_Dashboard_mit_seinen_Reitern()
         Ui.NeuerOrdner()
         Ui.F.Form1 = Nothing
         Ui.F.Konfig = Nothing
         Ui.F.DashBoard = Nothing
         Ui.F.Form1.Show()
         Ui.Pump(200)
-        Ui.F.Konfig.Button1.PerformClick()
-        Ui.F.Form1.ConMS1.Items("Dash").PerformClick()
+        Ui.F.Konfig.DashON.Checked = True
+        Ui.F.Konfig.CAS.PerformClick()
         Ui.Pump(300)
         Dim d = Ui.F.DashBoard
         Assert.True(d.Visible And d.TabControl1.Visible And d.DAG.Visible And d.InnoUeberschrift.Visible)

@@ -13,6 +13,11 @@ Public Class DashTests
         Dim p = Ui.NeuerOrdner()
         File.WriteAllText(p & "telbeZas_Setup.xml", "<Setup><Comunications CN=""Agent Smith"" ServerTCPIP=""127.0.0.1"" ServerPort=""" & s.Port &
             """ /><Aktivity /><Layout /><Dashboard " & dash & " ShowAgentView=""ON"" Dashboard=""ON"" ShowStat=""ON"" MailStat=""ON"" DashCalls=""2"" /></Setup>")
+        Return Oeffne()
+    End Function
+
+    ' (Re)starts the program on the current folder, with new windows.
+    Private Function Oeffne() As telbeZa.DashBoard
         Ui.F.Form1 = Nothing
         Ui.F.Konfig = Nothing
         Ui.F.DashBoard = Nothing
@@ -43,6 +48,8 @@ Public Class DashTests
         s.Tippe("call Sales 0301111111")
         s.Tippe("call Sales 0302222222")
         s.Tippe("call Sales 0303333333")
+        d.TabControl1.SelectedTab = d.TabPage2  ' (mono shows the first page only after a change)
+        d.TabControl1.SelectedTab = d.TabPage1
         Assert.True(Ui.Warte(Function() d.DCAca.Text = "3" And d.DCAPB.Value = 2 And d.DCAthov.Visible))
         Assert.Equal("2", d.AgLog.Text)
         Assert.Equal("4", d.DAGmax.Text)
@@ -135,12 +142,11 @@ Public Class DashTests
         d.GoKonfig.PerformClick()
         Ui.F.Konfig.iQM_Server.Checked = True
         Ui.F.Konfig.CAS.PerformClick()
-        d.Hide()
-        d.Show()
-        Assert.True(Ui.F.Form1.iQM_Admin And d.Visible)
+        ' the next start connects as admin and asks for the server status (4010)
+        d = Oeffne()
+        Assert.True(Ui.F.Form1.iQM_Admin And d.TabControl1.TabPages.Contains(d.Server1))
         d.TabControl1.SelectedTab = d.Server1
-        d.Achtung.PerformClick()
-        Assert.True(Ui.Warte(Function() d.UPTd.Text = "0000" And d.UPTs.Text <> "--" And d.RepFehler.Text = "0"))
+        Assert.True(Ui.Warte(Function() d.UPTd.Text = "0000" And d.UPTs.Text <> "--" And d.LWP01set.Text = "20" And d.LTHWWSet.Text = "60"))
         d.THWWSet.Text = "30"
         d.THWarm.PerformClick()
         Assert.Equal("wait", d.THWarm.Text)

@@ -21,8 +21,8 @@ Public Class SpracheTests
         Dim f = Ui.F.Form1
         Waehle("Deutsch")
         Assert.Equal(1, f.MeineSrache)
-        Assert.Equal({"Einstellungen", "Wartezeit", "angemeldet", "FREI", "frei", "Agenten"},
-                     {f.Setup.Text, f.Label15.Text, f.Label10.Text, f.LD3.Text, f.Label87.Text, Ui.F.DashBoard.DAG.Text})
+        Assert.Equal({"Einstellungen", "Wartezeit", "angemeldet", "FREI", "frei", "an-/abmelden", "Agenten"},
+                     {f.Setup.Text, f.Label15.Text, f.Label10.Text, f.LD3.Text, f.Label87.Text, f.ToolTip1.GetToolTip(f.StatChange), Ui.F.DashBoard.DAG.Text})
         ' Back to English: the texts the reader sets by name return; labels it finds by their English
         ' text keep the German one until the next start.
         Waehle("English")
