@@ -24,8 +24,6 @@ Partial Public Class Form1
         Else
             ' Erststart: Vorgaben speichern (setup_speichern liest sie mit setup_lesen zurueck)
             NurSetup = True
-            ' PC keyboard polls user32, which only Windows has
-            Konfig.KeyBON.Checked = (Environment.OSVersion.Platform = PlatformID.Win32NT)
             setup_speichern()
         End If
         sIVRlesen()

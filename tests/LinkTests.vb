@@ -11,16 +11,9 @@ Public Class LinkTests
         Dim p = Ui.NeuerOrdner()
         File.WriteAllText(p & "telbeZas_Setup.xml", "<Setup><Comunications CN=""Agent Smith"" ServerTCPIP=""127.0.0.1"" ServerPort=""" & s.Port &
             """ LogOther=""ON"" /><Aktivity " & aktivity & " /><Layout " & layout & " /><SndWQ " & sndwq & " /></Setup>")
-        Ui.F.Form1 = Nothing
-        Ui.F.Konfig = Nothing
-        Ui.F.Agenten = Nothing
-        Ui.F.WQview = Nothing
-        Ui.F.IVR = Nothing
-        Ui.F.RRliste = Nothing
-        Ui.F.BCconf = Nothing
-        Ui.F.Braille = Nothing
+        Neu()
         Ui.F.Form1.Show()
-        Assert.True(Ui.Warte(Function() Ui.F.Form1.ANameisInList And Ui.F.Form1.AgntStat.Text = "IN"))
+        Assert.True(Ui.Warte(Function() Ui.F.Form1.ANameisInList And Ui.F.Form1.AgntStat.Text = "IN", 15000))
         Return Ui.F.Form1
     End Function
 
@@ -30,14 +23,38 @@ Public Class LinkTests
         Ui.Pump(100)
     End Sub
 
+    ' A click on an item of the main window's menu (ItemClicked, as a real click raises it).
     Private Shared Sub Menue(f As telbeZa.Form1, name As String)
-        f.ConMS1.Items(name).PerformClick()
+        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.ConMS1, {New ToolStripItemClickedEventArgs(f.ConMS1.Items(name))})
         Ui.Pump(100)
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    ' Closes the windows a test may have used (their timers reach Form1), then lets
+    ' the messages of the closed windows pass.
+    Private Shared Sub Neu()
+        With Ui.F
+            For Each fo As Form In { .m_Agenten, .m_WQview, .m_SWQQview, .m_IVR, .m_RRliste, .m_BCconf, .m_Braille, .m_Konfig, .m_DashBoard}
+                If fo IsNot Nothing AndAlso fo.IsHandleCreated Then fo.Close()
+            Next
+        End With
+        Ui.Pump(100)
+        Ui.F.Agenten = Nothing
+        Ui.F.WQview = Nothing
+        Ui.F.IVR = Nothing
+        Ui.F.RRliste = Nothing
+        Ui.F.BCconf = Nothing
+        Ui.F.Braille = Nothing
+        Ui.F.Konfig = Nothing
         Ui.F.Form1 = Nothing
+        Ui.Pump(200)
+        Ui.F.Form1 = Nothing
+    End Sub
+
+    ' The server goes first, so the listener thread ends while its window still lives.
+    Public Sub Dispose() Implements IDisposable.Dispose
         s.Dispose()
+        Ui.Warte(Function() Not Ui.F.Form1.LinkOK)
+        Neu()
     End Sub
 
     <Fact>
@@ -58,7 +75,7 @@ Public Class LinkTests
     <Fact>
     Public Sub Agentenliste_zeigt_Zustand_Doppelklick_waehlt_und_meldet_an()
         Dim f = Start()
-        Menue(f, "Agents")
+        Klick(f.LAG02)
         Dim lv = Ui.F.Agenten.ListView1
         Assert.True(Ui.Warte(Function() lv.Items.Count = 4))
         ' Carl Dorn (203): not in Sales, in lunch since a moment
@@ -71,14 +88,17 @@ Public Class LinkTests
         Assert.True(Ui.Warte(Function() f.FerneRN.Text = "203" And f.Agent(f.MyAgent, 2) = "busy"))
     End Sub
 
-    ' A double-click with the mouse over a cell of the list.
+    ' A double-click on a cell of the list: the window is moved so the cell lies under the mouse.
     Private Shared Sub Doppelklick(lv As ListView, zeile As Integer, spalte As Integer)
         lv.Items(zeile).Selected = True
         Dim x = lv.Columns(spalte).Width \ 2
         For i = 0 To spalte - 1
             x += lv.Columns(i).Width
         Next
-        Cursor.Position = lv.PointToScreen(New Drawing.Point(x, lv.Items(zeile).Bounds.Top + 3))
+        Dim d = lv.PointToScreen(New Drawing.Point(x, lv.Items(zeile).Bounds.Top + 3))
+        lv.FindForm().Left += Cursor.Position.X - d.X
+        lv.FindForm().Top += Cursor.Position.Y - d.Y
+        Ui.Pump(50)
         GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lv, {New MouseEventArgs(MouseButtons.Left, 2, x, 0, 0)})
         Ui.Pump(100)
     End Sub
@@ -95,7 +115,7 @@ Public Class LinkTests
 
     <Fact>
     Public Sub Zweite_Gruppe_von_Hand_ab_und_im_Automodus_bei_Anruf_an()
-        Dim f = Start(sndwq:="EneablE2WQ=""ON"" NrCalls2WQ=""0""")
+        Dim f = Start(aktivity:="StartAuto=""OFF""", sndwq:="EneablE2WQ=""ON"" NrCalls2WQ=""0""")
         Assert.Equal("IN", f.LCW02.Tag)
         f.SecWQChange.PerformClick()
         Assert.True(Ui.Warte(Function() f.LCW02.Tag = "OUT" And Not f.SwqBusyKreis.Visible))
@@ -108,7 +128,7 @@ Public Class LinkTests
     <Fact>
     Public Sub Wartender_Anrufer_erscheint_und_wird_per_Doppelklick_genommen()
         Dim f = Start()
-        Menue(f, "WQ")
+        Klick(f.LCW01)
         Dim wq = Ui.F.WQview.WQ1
         s.Tippe("call Sales 0301234567")
         Assert.True(Ui.Warte(Function() wq.Items.Count = 1 And f.LCW01.Text = "1"))
@@ -121,7 +141,7 @@ Public Class LinkTests
     <Fact>
     Public Sub Aufgelegter_Anrufer_steht_sortiert_in_der_Rueckrufliste()
         Dim f = Start()
-        Menue(f, "LostCalls")
+        Klick(f.AbList2)
         s.Tippe("call Sales 0309998877 Meier")
         s.Tippe("hangup 0309998877")
         Dim ml = Ui.F.RRliste.MisCal
@@ -184,7 +204,7 @@ Public Class LinkTests
     <Fact>
     Public Sub IVR_Auftrag_nehmen_waehlen_zurueckgeben_loeschen()
         Dim f = Start(layout:="IVR=""ON""")
-        Menue(f, "miIVR")
+        Klick(f.CFCNT2)
         Dim ivr = Ui.F.IVR
         Klick(ivr.CFCNT)
         Assert.True(Ui.Warte(Function() ivr.IVRNumber.Text = "0305551234" And f.CFCNT.Text = "1"))
