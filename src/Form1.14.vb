@@ -3,8 +3,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Main link. While it is down, every 10th tick pings the server and connects again (the way
-    ''' Anfrage04 retries the master link). After a (re)connect the first requests go out. Then
-    ''' every line Listen has put into Arbeitsbuffer is worked off, oldest first.
+    ''' Anfrage04 retries the master link). Otherwise every line Listen has put into Arbeitsbuffer
+    ''' is worked off, oldest first; after a (re)connect the first requests go out.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         If Loadflag Then Exit Sub
@@ -15,10 +15,7 @@ Partial Public Class Form1
                 ' Listen ended on a read error: the dead connection is closed first.
                 If ListenErr Then
                     ListenErr = False
-                    Try
-                        client.Close()
-                    Catch ex As Exception
-                    End Try
+                    client.Close()
                 End If
                 Try
                     If My.Computer.Network.Ping(Konfig.iSSIPadr.Text, 500) Then ServerConnect()
@@ -27,6 +24,12 @@ Partial Public Class Form1
             End If
             Exit Sub
         End If
+        Do While Arbeitsbuffer.Items.Count > 0
+            InString = Arbeitsbuffer.Items(0)
+            Arbeitsbuffer.Items.RemoveAt(0)
+            Serverzeile()
+        Loop
+        ' The first requests after a (re)connect, after the handshake's answer that names the queues.
         If FirstStart Then
             FirstStart = False
             AkTimer.Enabled = True
@@ -42,11 +45,6 @@ Partial Public Class Form1
             End If
             myPBXstarten()
         End If
-        Do While Arbeitsbuffer.Items.Count > 0
-            InString = Arbeitsbuffer.Items(0)
-            Arbeitsbuffer.Items.RemoveAt(0)
-            Serverzeile()
-        Loop
     End Sub
 
     ''' <summary>
