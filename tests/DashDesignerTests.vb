@@ -3,7 +3,7 @@ Public Class DashDesignerTests
 
     <Fact>
     Public Sub Zeichne_listet_je_Viertelstunde_Anrufe_beantwortet_verloren()
-        Ui.F.DashBoard = Nothing
+        Ui.Neu()
         Dim d = Ui.F.DashBoard, f = Ui.F.Form1
         f.Quarterfeld = New Double(99, 19) {}
         f.Quarterfeld(29, 4) = 12

@@ -18,10 +18,7 @@ Public Class DashTests
 
     ' (Re)starts the program on the current folder, with new windows.
     Private Function Oeffne() As telbeZa.DashBoard
-        Ui.F.Form1 = Nothing
-        Ui.F.Konfig = Nothing
-        Ui.F.DashBoard = Nothing
-        Ui.F.Agenten = Nothing
+        Ui.Neu()
         Ui.F.Form1.Show()
         Assert.True(Ui.Warte(Function() Ui.F.Form1.ANameisInList))
         ' a week or a month is fetched one day per AkTimer tick: faster here
@@ -36,9 +33,9 @@ Public Class DashTests
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Ui.F.Form1 = Nothing
-        Ui.F.DashBoard = Nothing
         s.Dispose()
+        Ui.Warte(Function() Not Ui.F.Form1.LinkOK)
+        Ui.Neu()
         Threading.Thread.CurrentThread.CurrentCulture = kultur
     End Sub
 

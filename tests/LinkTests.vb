@@ -11,7 +11,7 @@ Public Class LinkTests
         Dim p = Ui.NeuerOrdner()
         File.WriteAllText(p & "telbeZas_Setup.xml", "<Setup><Comunications CN=""Agent Smith"" ServerTCPIP=""127.0.0.1"" ServerPort=""" & s.Port &
             """ LogOther=""ON"" /><Aktivity " & aktivity & " /><Layout " & layout & " /><SndWQ " & sndwq & " /></Setup>")
-        Neu()
+        Ui.Neu()
         Ui.F.Form1.Show()
         Assert.True(Ui.Warte(Function() Ui.F.Form1.ANameisInList And Ui.F.Form1.AgntStat.Text = "IN", 15000))
         Return Ui.F.Form1
@@ -29,32 +29,11 @@ Public Class LinkTests
         Ui.Pump(100)
     End Sub
 
-    ' Closes the windows a test may have used (their timers reach Form1), then lets
-    ' the messages of the closed windows pass.
-    Private Shared Sub Neu()
-        With Ui.F
-            For Each fo As Form In { .m_Agenten, .m_WQview, .m_SWQQview, .m_IVR, .m_RRliste, .m_BCconf, .m_Braille, .m_Konfig, .m_DashBoard}
-                If fo IsNot Nothing AndAlso fo.IsHandleCreated Then fo.Close()
-            Next
-        End With
-        Ui.Pump(100)
-        Ui.F.Agenten = Nothing
-        Ui.F.WQview = Nothing
-        Ui.F.IVR = Nothing
-        Ui.F.RRliste = Nothing
-        Ui.F.BCconf = Nothing
-        Ui.F.Braille = Nothing
-        Ui.F.Konfig = Nothing
-        Ui.F.Form1 = Nothing
-        Ui.Pump(200)
-        Ui.F.Form1 = Nothing
-    End Sub
-
     ' The server goes first, so the listener thread ends while its window still lives.
     Public Sub Dispose() Implements IDisposable.Dispose
         s.Dispose()
         Ui.Warte(Function() Not Ui.F.Form1.LinkOK)
-        Neu()
+        Ui.Neu()
     End Sub
 
     <Fact>

@@ -13,9 +13,7 @@ Public Class SpracheTests
     <Fact>
     Public Sub Sprache_wechselt_die_Texte_und_zurueck()
         Ui.NeuerOrdner()
-        Ui.F.Form1 = Nothing
-        Ui.F.Konfig = Nothing
-        Ui.F.DashBoard = Nothing
+        Ui.Neu()
         Ui.F.Form1.Show()
         Ui.Pump(200)
         Dim f = Ui.F.Form1

@@ -5,9 +5,7 @@ Public Class StartTests
     ' A (re)start of the program: its windows are new, and the main window is shown as
     ' My.Application shows it (Load runs).
     Private Shared Function Neustart() As telbeZa.Form1
-        Ui.F.Form1 = Nothing
-        Ui.F.Konfig = Nothing
-        Ui.F.BCconf = Nothing
+        Ui.Neu()
         Ui.F.Form1.Show()
         Ui.Pump(200)
         Return Ui.F.Form1
