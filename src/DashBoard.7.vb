@@ -800,7 +800,7 @@ Partial Public Class DashBoard
 
     End Sub
 
-    '' Alloc Felder: eine Zeile je Balken in die Werteliste neben dem Diagramm (flag: CBval1 mit Anrufen, beantwortet, verloren; sonst CBval2 mit dem Wert des Jobs)
+    ' Alloc Felder: eine Zeile je Balken in die Werteliste neben dem Diagramm (flag: CBval1 mit Anrufen, beantwortet, verloren; sonst CBval2 mit dem Wert des Jobs)
     Sub ItemDef(ByVal xy As Integer, ByVal v As Integer, ByVal x As Integer, ByVal maxArry As Integer, ByVal flag As Boolean)
         Dim Zeit As String
         Dim Wert As Double = Form1.Quarterfeld(x + v, maxArry)
