@@ -69,15 +69,20 @@ Public Class LinkTests
 
     ' A double-click on a cell of the list: the window is moved so the cell lies under the mouse.
     Private Shared Sub Doppelklick(lv As ListView, zeile As Integer, spalte As Integer)
-        lv.Items(zeile).Selected = True
         Dim x = lv.Columns(spalte).Width \ 2
         For i = 0 To spalte - 1
             x += lv.Columns(i).Width
         Next
-        Dim d = lv.PointToScreen(New Drawing.Point(x, lv.Items(zeile).Bounds.Top + 3))
-        lv.FindForm().Left += Cursor.Position.X - d.X
-        lv.FindForm().Top += Cursor.Position.Y - d.Y
-        Ui.Pump(50)
+        ' The move reaches the window system later: it is repeated until the cell is there.
+        Assert.True(Ui.Warte(Function()
+                                 Dim d = lv.PointToScreen(New Drawing.Point(x, lv.Items(zeile).Bounds.Top + 3))
+                                 If d = Cursor.Position Then Return True
+                                 lv.FindForm().Left += Cursor.Position.X - d.X
+                                 lv.FindForm().Top += Cursor.Position.Y - d.Y
+                                 Ui.Pump(50)
+                                 Return False
+                             End Function, 3000))
+        lv.Items(zeile).Selected = True
         GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lv, {New MouseEventArgs(MouseButtons.Left, 2, x, 0, 0)})
         Ui.Pump(100)
     End Sub

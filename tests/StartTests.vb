@@ -90,7 +90,7 @@ Public Class StartTests
         Assert.Contains("1;Zentrale;zen;;0301234;;;;Agent 7", File.ReadAllText(p & "telbeZa_SD_Agent 7.txt"))
         Menue("Speed")
         Assert.False(Ui.F.BCconf.Visible)
-        Ui.F.BCconf = Nothing
+        Ui.F.m_BCconf = Nothing
         Menue("Speed")
         Dim taste = Ui.F.BCconf.Controls("ZT1")
         Assert.Equal("ZEN", taste.Text)

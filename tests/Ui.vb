@@ -20,34 +20,30 @@ Friend Module Ui
         Return ordner & Path.DirectorySeparatorChar
     End Function
 
-    ' A restart of the program: closes the windows a test may have used (their timers reach
-    ' Form1), lets the messages of the closed windows pass, then gives new default instances.
+    ' A restart of the program: hides the windows a test may have used and stops their timers,
+    ' then gives new default instances. The old windows are not disposed: Mono still sends them
+    ' paint messages, which a disposed window can't take.
     Public Sub Neu()
-        RemoveHandler Application.ThreadException, AddressOf Verworfen
-        AddHandler Application.ThreadException, AddressOf Verworfen
         With F
-            For Each fo As Form In { .m_Agenten, .m_WQview, .m_SWQQview, .m_IVR, .m_RRliste, .m_BCconf, .m_Braille, .m_Konfig, .m_DashBoard}
-                If fo IsNot Nothing AndAlso fo.IsHandleCreated Then fo.Close()
+            For Each fo As Form In { .m_Form1, .m_Agenten, .m_WQview, .m_SWQQview, .m_IVR, .m_RRliste, .m_BCconf, .m_Braille, .m_Konfig, .m_DashBoard}
+                If fo IsNot Nothing AndAlso Not fo.IsDisposed Then
+                    fo.Hide()
+                    Dim c = fo.GetType().GetField("components", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(fo)
+                    If c IsNot Nothing Then c.Dispose()
+                End If
             Next
+            Pump(200)
+            .m_Form1 = Nothing
+            .m_Agenten = Nothing
+            .m_WQview = Nothing
+            .m_SWQQview = Nothing
+            .m_IVR = Nothing
+            .m_RRliste = Nothing
+            .m_BCconf = Nothing
+            .m_Braille = Nothing
+            .m_Konfig = Nothing
+            .m_DashBoard = Nothing
         End With
-        Pump(100)
-        F.Agenten = Nothing
-        F.WQview = Nothing
-        F.SWQQview = Nothing
-        F.IVR = Nothing
-        F.RRliste = Nothing
-        F.BCconf = Nothing
-        F.Braille = Nothing
-        F.Konfig = Nothing
-        F.DashBoard = Nothing
-        F.Form1 = Nothing
-        Pump(200)
-        F.Form1 = Nothing
-    End Sub
-
-    ' Mono still sends paint messages to the windows closed here; only those are dropped.
-    Private Sub Verworfen(sender As Object, e As Threading.ThreadExceptionEventArgs)
-        If TypeOf e.Exception IsNot ObjectDisposedException Then Throw e.Exception
     End Sub
 
     ' Lets the forms' timers and events run for the given time.
