@@ -141,7 +141,7 @@ Public Class DashTests
         Ui.F.Konfig.CAS.PerformClick()
         ' the next start connects as admin and asks for the server status (4010)
         d = Oeffne()
-        Assert.True(Ui.F.Form1.iQM_Admin And d.TabControl1.TabPages.Contains(d.Server1))
+        Assert.True(telbeZa.Form1.iQM_Admin And d.TabControl1.TabPages.Contains(d.Server1))
         d.TabControl1.SelectedTab = d.Server1
         Assert.True(Ui.Warte(Function() d.UPTd.Text = "0000" And d.UPTs.Text <> "--" And d.LWP01set.Text = "20" And d.LTHWWSet.Text = "60"))
         d.THWWSet.Text = "30"
