@@ -87,7 +87,8 @@ Partial Public Class DashBoard
                 Case "85SUPV"
                     Dim n As String = "SuL" & f(0)
                     Setze(n & "lab", f(1)) : Setze(n & "cw", f(2)) : Setze(n & "peak", f(3))
-                    Setze(n & "tcm", TimeSpan.FromSeconds(Val(f(4))).ToString())
+                    Form1.DisplayTime(Val(f(4)))
+                    Setze(n & "tcm", Form1.SuTime)
                     Setze(n & "ct", f(5)) : Setze(n & "cg", f(6)) : Setze(n & "pg", f(7) & "%")
                     Setze(n & "cm", f(8)) : Setze(n & "pm", f(9) & "%") : Setze(n & "ad", f(10)) : Setze(n & "at", f(11))
                     Dim Bar As ProgressBar = Controls.Find("SuP" & f(0) & "bar", True)(0)

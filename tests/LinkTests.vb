@@ -23,12 +23,6 @@ Public Class LinkTests
         Ui.Pump(100)
     End Sub
 
-    ' A click on an item of the main window's menu (ItemClicked, as a real click raises it).
-    Private Shared Sub Menue(f As telbeZa.Form1, name As String)
-        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.ConMS1, {New ToolStripItemClickedEventArgs(f.ConMS1.Items(name))})
-        Ui.Pump(100)
-    End Sub
-
     ' The server goes first, so the listener thread ends while its window still lives.
     Public Sub Dispose() Implements IDisposable.Dispose
         s.Dispose()
@@ -218,7 +212,7 @@ Public Class LinkTests
         Ui.F.Konfig.SpeedPath.Text = telbeZa.Form1.Pfad
         File.WriteAllText(telbeZa.Form1.Pfad & "telbeZa_SD_Agent Smith.txt", "1;Zentrale;zen;;0301234;;;;Agent Smith" & vbCrLf)
         f.Speed.Available = True
-        Menue(f, "Speed")
+        Ui.Menue("Speed")
         CType(Ui.F.BCconf.Controls("ZT1"), Button).PerformClick()
         Assert.True(Ui.Warte(Function() f.FerneRN.Text = "0301234"))
     End Sub

@@ -11,14 +11,6 @@ Public Class StartTests
         Return Ui.F.Form1
     End Function
 
-    ' A click on an item of the main window's menu (GoKonfig), in the order a real click has:
-    ' the menu's ItemClicked, then CheckOnClick turns the item's tick.
-    Private Shared Sub Menue(name As String)
-        Dim m = Ui.F.Form1.ConMS1, i As ToolStripMenuItem = m.Items(name)
-        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m, {New ToolStripItemClickedEventArgs(i)})
-        If i.CheckOnClick Then i.Checked = Not i.Checked
-        Ui.Pump(100)
-    End Sub
 
     <Fact>
     Public Sub Einstellungen_aus_Konfig_sind_nach_Neustart_da()
@@ -77,7 +69,7 @@ Public Class StartTests
         Dim f = Neustart()
         Ui.F.Konfig.CN.Text = "Agent 7"
         Ui.F.Konfig.SpeedPath.Text = p
-        Menue("Speed")
+        Ui.Menue("Speed")
         With Ui.F.BCconf
             Assert.True(.Visible)
             .GoKonfig.PerformClick()
@@ -88,10 +80,10 @@ Public Class StartTests
             .GoKonfig.PerformClick()
         End With
         Assert.Contains("1;Zentrale;zen;;0301234;;;;Agent 7", File.ReadAllText(p & "telbeZa_SD_Agent 7.txt"))
-        Menue("Speed")
+        Ui.Menue("Speed")
         Assert.False(Ui.F.BCconf.Visible)
         Ui.F.m_BCconf = Nothing
-        Menue("Speed")
+        Ui.Menue("Speed")
         Dim taste = Ui.F.BCconf.Controls("ZT1")
         Assert.Equal("ZEN", taste.Text)
         Assert.Equal("0301234", taste.Tag)
@@ -105,9 +97,9 @@ Public Class StartTests
         Dim namen = {"WQ", "LostCalls", "Agents", "miBraille", "Dash", "miIVR", "Speed", "Setup"}
         Dim fenster As Form() = {Ui.F.WQview, Ui.F.RRliste, Ui.F.Agenten, Ui.F.Braille, Ui.F.DashBoard, Ui.F.IVR, Ui.F.BCconf, Ui.F.Konfig}
         For i = 0 To namen.Length - 1
-            Menue(namen(i))
+            Ui.Menue(namen(i))
             Assert.True(fenster(i).Visible, namen(i) & " offen")
-            If namen(i) = "Setup" Then Ui.F.Konfig.Button1.PerformClick() Else Menue(namen(i))
+            If namen(i) = "Setup" Then Ui.F.Konfig.Button1.PerformClick() Else Ui.Menue(namen(i))
             Assert.False(fenster(i).Visible, namen(i) & " zu")
         Next
     End Sub

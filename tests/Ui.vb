@@ -46,6 +46,15 @@ Friend Module Ui
         End With
     End Sub
 
+    ' A click on an item of the main window's menu, in the order a real click has: the menu's
+    ' ItemClicked (Mono's PerformClick raises none), then CheckOnClick turns the item's tick.
+    Public Sub Menue(name As String)
+        Dim m = F.Form1.ConMS1, i As ToolStripMenuItem = m.Items(name)
+        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m, {New ToolStripItemClickedEventArgs(i)})
+        If i.CheckOnClick Then i.Checked = Not i.Checked
+        Pump(100)
+    End Sub
+
     ' Lets the forms' timers and events run for the given time.
     Public Sub Pump(ms As Integer)
         Dim bis = DateTime.Now.AddMilliseconds(ms)
