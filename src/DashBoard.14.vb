@@ -38,12 +38,12 @@ Partial Public Class DashBoard
                         Form1.Quarterfeld = New Double(99, 19) {}
                     End If
                     Zeichne(False)
-                    Dim Ges As Double = Form1.Quarterfeld(98, 4), Ver As Double = Form1.Quarterfeld(98, 5)
+                    Dim Ges As Double = Form1.Quarterfeld(98, 4), Ver As Double = Form1.Quarterfeld(98, 5), Bea As Double = Form1.Quarterfeld(98, 6)
                     PB1Gesp.Text = Ges.ToString
-                    PB1beantw.Text = (Ges - Ver).ToString
+                    PB1beantw.Text = Bea.ToString
                     PB1missed.Text = Ver.ToString
                     PB1geP.Text = If(Ges > 0, "100%", "")
-                    PB1beP.Text = If(Ges > 0, ((Ges - Ver) / Ges).ToString("0%"), "")
+                    PB1beP.Text = If(Ges > 0, (Bea / Ges).ToString("0%"), "")
                     PB1miP.Text = If(Ges > 0, (Ver / Ges).ToString("0%"), "")
                 Case "40STAT"
                     UPTd.Text = (Val(f(0)) \ 86400).ToString("0000")

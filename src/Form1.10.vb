@@ -373,6 +373,7 @@ Partial Public Class Form1
 
         If RRliste.Visible = False Then
             RRLs()
+            RRliste.Show()
             If Konfig.Docking.Checked Then DockMyWin()
             LostCalls.Checked = True
         Else

@@ -93,9 +93,9 @@ Partial Public Class Form1
             MyNoteNumber.Text = NoteBox.SelectedItem
             FileOpen(12, NotePath & MyNoteNumber.Text & ".txt", OpenMode.Input)
             Do
-                ' LineInput drops line breaks, so a note with several lines comes back as one
-                ' joined string.
+                ' LineInput drops the line break; it is put back between the lines.
                 NoteX = NoteX & LineInput(12)
+                If Not EOF(12) Then NoteX = NoteX & vbCrLf
             Loop Until EOF(12)
             NoteText.Text = NoteX
             FileClose(12)
@@ -124,9 +124,9 @@ Partial Public Class Form1
         CheckAscII()
         If MyNoteNumber.Text = "" Then Exit Sub
         If MyNoteNumber.Text <> "" Then
-            ' The message is "05", the number, ';', the CN text, ';', then the note. For example,
-            ' 4711, "A1" and "hi" give "054711;A1;hi".
-            SendToServer("05" & MyNoteNumber.Text & ";" & Konfig.CN.Text & ";" & NoteText.Text)
+            ' The message is "05", the number, ';', the CN text, ';', then the note with its line
+            ' breaks as "%10". For example, 4711, "A1" and "hi" give "054711;A1;hi".
+            SendToServer("05" & MyNoteNumber.Text & ";" & Konfig.CN.Text & ";" & Replace(Replace(NoteText.Text, vbCrLf, vbLf), vbLf, "%10"))
         End If
         ' Both fields are cleared only after sending, which hides the note buttons through
         ' TextChanged.

@@ -29,7 +29,12 @@ Partial Public Class Form1
         sIVRlesen()
         PosLesen(Me, "telbeZaPos.txt")
         BrailleAnzeigen()
-        If Konfig.DashON.Checked Then DashBoard.Show()
+        If Konfig.DashON.Checked Then
+            DashBoard.Show()
+            ' setup_lesen showed it before DashAgent was read: the admin check again, the menu ticked
+            DashBoard.Dashb_chk()
+            Dash.Checked = True
+        End If
         IPadapter()
         KebTimer.Enabled = True
         Mitternacht.Enabled = True
@@ -94,10 +99,12 @@ Partial Public Class Form1
     ''' widths AgCol, which are also set on the columns already built.
     ''' </summary>
     Public Sub agenten_lesen()
-        Dim IXA() As Integer = {150, 60, 60, 60, 90, 60, 120}
+        Dim Vorgabe() As Integer = {150, 60, 60, 60, 90, 60, 120}
+        Dim IXA() As Integer = Vorgabe.Clone()
         PosLesen(Agenten, "telbeZaen.txt", IXA)
         For ct = 0 To 6
-            AgCol(ct) = IXA(ct)
+            ' a column saved at the 1-pixel placeholder width keeps its default
+            AgCol(ct) = If(IXA(ct) = 1, Vorgabe(ct), IXA(ct))
             ' die 1-Pixel-Platzhalterspalte bleibt
             If ct < Agenten.ListView1.Columns.Count AndAlso Agenten.ListView1.Columns(ct).Width <> 1 Then Agenten.ListView1.Columns(ct).Width = AgCol(ct)
         Next

@@ -1,6 +1,9 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    ' Lines at the head of Arbeitsbuffer already worked off and kept for the traffic list
+    Private TrafficZeilen As Integer
+
     ''' <summary>
     ''' Main link. While it is down, every 10th tick pings the server and connects again (the way
     ''' Anfrage04 retries the master link). Otherwise every line Listen has put into Arbeitsbuffer
@@ -24,9 +27,16 @@ Partial Public Class Form1
             End If
             Exit Sub
         End If
-        Do While Arbeitsbuffer.Items.Count > 0
-            InString = Arbeitsbuffer.Items(0)
-            Arbeitsbuffer.Items.RemoveAt(0)
+        ' While the traffic list is shown (debug), the lines worked off stay in it.
+        If Not TrafficSchow Then
+            For k As Integer = 1 To TrafficZeilen
+                Arbeitsbuffer.Items.RemoveAt(0)
+            Next
+            TrafficZeilen = 0
+        End If
+        Do While Arbeitsbuffer.Items.Count > TrafficZeilen
+            InString = Arbeitsbuffer.Items(TrafficZeilen)
+            If TrafficSchow Then TrafficZeilen += 1 Else Arbeitsbuffer.Items.RemoveAt(0)
             Serverzeile()
         Loop
         ' The first requests after a (re)connect, after the handshake's answer that names the queues.
@@ -59,6 +69,7 @@ Partial Public Class Form1
         End If
         If MFirststart Then
             MFirststart = False
+            AkTimer.Enabled = True
             MSendToServer("99SendData")
         End If
         Dim sd As Boolean = SwapDate
@@ -131,6 +142,7 @@ Partial Public Class Form1
                     If Mid(InString, 7) = "" Then
                         lv.Items.Clear()
                         If lv.Columns.Count = 0 Then
+                            lv.ForeColor = Color.FromArgb(255, lv.ForeColor)
                             lv.Columns.Add("", 30)
                             lv.Columns.Add("", 140)
                             lv.Columns.Add("", 60)

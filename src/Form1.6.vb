@@ -71,6 +71,7 @@ Partial Public Class Form1
                 Else
                     .WriteAttributeString("SwapDD", "OFF")
                 End If
+                .WriteAttributeString("MSwapDD", If(Konfig.MSwapDD.Checked, "ON", "OFF"))
                 'iqm password
                 '--------------
                 .WriteAttributeString("iQMpassword", AESver(Konfig.iQMpassword.Text))

@@ -1623,7 +1623,7 @@ Partial Public Class Form1
                 DashBoard.WocheML = "              LU           MA           ME          GI           VE           SA           DO"
 
             Case Else
-                DashBoard.WocheML = "              MO           TH           WE          TH           FR           SA           SU"
+                DashBoard.WocheML = "              MO           TU           WE          TH           FR           SA           SU"
 
         End Select
 

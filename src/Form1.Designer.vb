@@ -1061,7 +1061,7 @@ Partial Class Form1
         Me.Arbeitsbuffer.HorizontalScrollbar = True
         Me.Arbeitsbuffer.Location = New System.Drawing.Point(4, 74)
         Me.Arbeitsbuffer.Name = "Arbeitsbuffer"
-        Me.Arbeitsbuffer.Size = New System.Drawing.Size(262, 160)
+        Me.Arbeitsbuffer.Size = New System.Drawing.Size(262, 94)
         Me.Arbeitsbuffer.TabStop = False
         Me.Arbeitsbuffer.Visible = False
         Me.MArbeitsbuffer.Location = New System.Drawing.Point(4, 74)

@@ -1,15 +1,14 @@
 ' The dashboard against the stand-in queue server: live figures, statistics of a day, week and
 ' month, the statistics mail, the supervisor view and the admin tab. The program runs as
-' "Agent Smith" (ext 201, in Sales and Support of example-data.txt) with a British date format.
+' "Agent Smith" (ext 201, in Sales and Support of example-data.txt), under the day-first locale the
+' README's test command sets.
 Public Class DashTests
     Implements IDisposable
 
     Private ReadOnly s As New Server()
-    Private ReadOnly kultur As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
     Private ReadOnly ordner As String = Path.Combine(Path.GetTempPath(), "telbeZa-srv-" & s.Port) & Path.DirectorySeparatorChar
 
     Private Function Start(Optional dash As String = "") As telbeZa.DashBoard
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
         Dim p = Ui.NeuerOrdner()
         File.WriteAllText(p & "telbeZas_Setup.xml", "<Setup><Comunications CN=""Agent Smith"" ServerTCPIP=""127.0.0.1"" ServerPort=""" & s.Port &
             """ /><Aktivity /><Layout /><Dashboard " & dash & " ShowAgentView=""ON"" Dashboard=""ON"" ShowStat=""ON"" MailStat=""ON"" DashCalls=""2"" /></Setup>")
@@ -36,7 +35,6 @@ Public Class DashTests
         s.Dispose()
         Ui.Warte(Function() Not Ui.F.Form1.LinkOK)
         Ui.Neu()
-        Threading.Thread.CurrentThread.CurrentCulture = kultur
     End Sub
 
     <Fact>
@@ -63,11 +61,12 @@ Public Class DashTests
         s.Tippe("answer 201")
         s.Tippe("transfer 201 0800123")
         s.Tippe("hangup 0302222222")
+        s.Tippe("call Sales 0303333333")
         Assert.True(Ui.Warte(Function() d.Jobtimer.Enabled And d.OUTmessage.Text = "" And Not Ui.F.Form1.LinkBusy))
         d.Statistics.PerformClick()
-        Assert.True(Geladen(d, "2"))
-        Assert.Equal("1", d.PB1missed.Text)
-        Assert.Equal("50%", d.PB1beP.Text)
+        Assert.True(Geladen(d, "3"))
+        ' the caller still waiting is neither answered nor missed
+        Assert.Equal({"1", "1", "33%"}, {d.PB1beantw.Text, d.PB1missed.Text, d.PB1beP.Text})
         d.Job2.PerformClick()
         Assert.Equal(d.Job2.Tag, d.Tab2Beschr.Text)
         Assert.Equal("1", d.xDurchschn.Text)
@@ -141,7 +140,7 @@ Public Class DashTests
         Ui.F.Konfig.CAS.PerformClick()
         ' the next start connects as admin and asks for the server status (4010)
         d = Oeffne()
-        Assert.True(telbeZa.Form1.iQM_Admin And d.TabControl1.TabPages.Contains(d.Server1))
+        Assert.True(telbeZa.Form1.iQM_Admin And d.TabControl1.TabPages.Contains(d.Server1) And Ui.F.Form1.Dash.Checked)
         d.TabControl1.SelectedTab = d.Server1
         Assert.True(Ui.Warte(Function() d.UPTd.Text = "0000" And d.UPTs.Text <> "--" And d.LWP01set.Text = "20" And d.LTHWWSet.Text = "60"))
         d.THWWSet.Text = "30"
@@ -152,5 +151,7 @@ Public Class DashTests
         d.Server_ResetButt2.PerformClick()
         Assert.Equal("-------", d.AH02TC.Text)
         Assert.True(Ui.Warte(Function() d.AH02TC.Text = "0" And d.Mainlog.Items.Contains("statistics reset by Agent Smith")))
+        Ui.Menue("Dash")
+        Assert.False(d.Visible)
     End Sub
 End Class

@@ -6,11 +6,11 @@ Public Class LinkTests
     Private ReadOnly s As New Server()
 
     ' Starts the program on a fresh folder with a settings file for the stand-in; extra attributes
-    ' for the elements Aktivity, Layout and SndWQ.
-    Private Function Start(Optional aktivity As String = "", Optional layout As String = "", Optional sndwq As String = "") As telbeZa.Form1
+    ' for the elements Comunications, Aktivity, Layout and SndWQ.
+    Private Function Start(Optional aktivity As String = "", Optional layout As String = "", Optional sndwq As String = "", Optional comm As String = "") As telbeZa.Form1
         Dim p = Ui.NeuerOrdner()
         File.WriteAllText(p & "telbeZas_Setup.xml", "<Setup><Comunications CN=""Agent Smith"" ServerTCPIP=""127.0.0.1"" ServerPort=""" & s.Port &
-            """ LogOther=""ON"" /><Aktivity " & aktivity & " /><Layout " & layout & " /><SndWQ " & sndwq & " /></Setup>")
+            """ LogOther=""ON"" " & comm & " /><Aktivity " & aktivity & " /><Layout " & layout & " /><SndWQ " & sndwq & " /></Setup>")
         Ui.Neu()
         Ui.F.Form1.Show()
         Assert.True(Ui.Warte(Function() Ui.F.Form1.ANameisInList And Ui.F.Form1.AgntStat.Text = "IN", 15000))
@@ -37,6 +37,15 @@ Public Class LinkTests
         Assert.Equal("Support", f.SQueue)
         Assert.True(f.SWQexist)
         Assert.Equal("201", f.Agent(f.MyAgentPosition, 0))
+        ' debug: a click on the missed-calls count shows the traffic list, which keeps the lines
+        ' worked off and leaves the count free for the click that hides it
+        Ui.F.Konfig.MyDBGon.Checked = True
+        Klick(f.LCA01)
+        s.Tippe("call Sales 0301234567")
+        Assert.True(Ui.Warte(Function() f.LCW01.Text = "1" And f.Arbeitsbuffer.Items.Count > 0))
+        Assert.Same(f.LCA01, f.GetChildAtPoint(New Drawing.Point(f.LCA01.Left + 30, f.LCA01.Top + 9), GetChildAtPointSkip.Invisible))
+        Klick(f.LCA01)
+        Assert.True(Ui.Warte(Function() Not f.Arbeitsbuffer.Visible And f.Arbeitsbuffer.Items.Count = 0))
         s.Stopp()
         Assert.True(Ui.Warte(Function() Not f.LinkOK))
         f.MQueue = ""
@@ -55,10 +64,25 @@ Public Class LinkTests
         Assert.Equal("Carl Dorn", lv.Items(2).SubItems(1).Text)
         Assert.StartsWith("N", lv.Items(2).SubItems(2).Text)
         Assert.StartsWith(telbeZa.Form1.Presence(3, f.MeineSrache) & " (", lv.Items(2).SubItems(f.sdig).Text)
+        ' refused while his phone is unregistered: the refusal is his, the own agent stays out
+        f.StatChange.PerformClick()
+        Assert.True(Ui.Warte(Function() f.AgntStat.Text = "OUT"))
+        s.Tippe("dereg 203")
+        Doppelklick(lv, 2, 2)
+        Assert.True(Ui.Warte(Function() s.Ausgabe.Contains("<10Carl Dorn&#Sales")))
+        Ui.Pump(500)
+        Assert.Equal("OUT", f.AgntStat.Text)
+        s.Tippe("reg 203")
         Doppelklick(lv, 2, 2)
         Assert.True(Ui.Warte(Function() Not lv.Items(2).SubItems(2).Text.StartsWith("N")))
         Doppelklick(lv, 2, 0)
         Assert.True(Ui.Warte(Function() f.FerneRN.Text = "203" And f.Agent(f.MyAgent, 2) = "busy"))
+        ' closed with the call column as placeholder, opened again with "See Calls of Agents"
+        Klick(f.LAG02)
+        f.SeeCallDetail = True
+        Klick(f.LAG02)
+        Assert.True(Ui.Warte(Function() lv.Columns(5).Text = "<-->"))
+        Assert.Equal(60, lv.Columns(5).Width)
     End Sub
 
     ' A double-click on a cell of the list: the window is moved so the cell lies under the mouse.
@@ -81,12 +105,19 @@ Public Class LinkTests
         Ui.Pump(100)
     End Sub
 
+    ' In master mode the sign-in goes to the master server, whose lines don't change the own queues.
     <Fact>
-    Public Sub StatChange_meldet_aus_und_wieder_an()
-        Dim f = Start()
+    Public Sub StatChange_meldet_beim_Master_aus_und_wieder_an()
+        Dim f = Start(comm:="MServerTCPIP=""127.0.0.1"" MServerPort=""" & s.MPort & """")
+        Assert.True(Ui.Warte(Function() f.MLinkOK And s.Ausgabe.Contains("(master)") And f.AkTimer.Enabled))
+        s.Tippe("call Sales 0301234567")
+        Assert.True(Ui.Warte(Function() f.LCW01.Text = "1"))
+        Ui.Pump(300)
+        Assert.Equal({"Sales", "Support", "1"}, {f.MQueue, f.SQueue, f.LCW01.Text})
         f.StatChange.PerformClick()
         Assert.True(f.BusyKreis.Visible)
         Assert.True(Ui.Warte(Function() f.AgntStat.Text = "OUT" And Not f.BusyKreis.Visible))
+        Assert.Contains("<13Agent Smith&#Sales", s.Ausgabe)
         f.StatChange.PerformClick()
         Assert.True(Ui.Warte(Function() f.AgntStat.Text = "IN"))
     End Sub
@@ -111,6 +142,8 @@ Public Class LinkTests
         s.Tippe("call Sales 0301234567")
         Assert.True(Ui.Warte(Function() wq.Items.Count = 1 And f.LCW01.Text = "1"))
         Assert.Equal("0301234567", wq.Items(0).SubItems(1).Text)
+        ' the designers' transparent text colour is drawn opaque in both lists
+        Assert.Equal({Drawing.Color.White.ToArgb(), Drawing.Color.White.ToArgb()}, {wq.ForeColor.ToArgb(), Ui.F.SWQQview.WQ2.ForeColor.ToArgb()})
         wq.FocusedItem = wq.Items(0)
         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(wq, {EventArgs.Empty})
         Assert.True(Ui.Warte(Function() f.FerneRN.Text = "0301234567" And wq.Items.Count = 0 And f.LCW01.Text = "0"))
@@ -126,7 +159,14 @@ Public Class LinkTests
         Assert.True(Ui.Warte(Function() ml.Items.Count = 3))
         Assert.Equal("2", f.AbList2.Text)
         Assert.Equal("Meier-0309998877", ml.Items(0).Text)
+        ' 17:21 of the same day comes before 09:40
         Assert.Equal("Miller-0301234567", ml.Items(1).Text)
+        Assert.EndsWith(" 17:21", ml.Items(1).SubItems(1).Text)
+        ' the alarm button opens the list too
+        Klick(f.AbList2)
+        Assert.False(Ui.F.RRliste.Visible)
+        Klick(f.SWmissCalls)
+        Assert.True(Ui.F.RRliste.Visible And f.LostCalls.Checked)
     End Sub
 
     <Fact>
@@ -154,9 +194,11 @@ Public Class LinkTests
         s.Tippe("call Sales 0301234567")
         s.Tippe("answer 201")
         s.Tippe("end 201")
-        Assert.True(Ui.Warte(Function() f.NachbeAUS.Visible And f.WrapupCNT.Text = "20"))
+        ' the server counts the 20 s down; an extension adds the seconds left
+        Assert.True(Ui.Warte(Function() f.NachbeAUS.Visible And Val(f.WrapupCNT.Text) > 10 And Val(f.WrapupCNT.Text) < 20))
+        Dim rest = Val(f.WrapupCNT.Text)
         Klick(f.WrapupCNT)
-        Assert.True(Ui.Warte(Function() Val(f.WrapupCNT.Text) > 20))
+        Assert.True(Ui.Warte(Function() s.Ausgabe.Contains("<14" & rest & "Agent Smith") And Val(f.WrapupCNT.Text) > rest))
         f.NachbeAUS.PerformClick()
         Assert.True(Ui.Warte(Function() f.Agent(f.MyAgent, 2) = "IDLE" And Not f.WrapupCNT.Visible))
     End Sub
@@ -196,6 +238,11 @@ Public Class LinkTests
         Klick(ivr.Achtung)
         Assert.True(Ui.Warte(Function() ivr.IVRNumber.Text = "0897776655" And f.CFCNT.Text = "0"))
         Assert.Equal("printer fault" & vbLf & "please call after 14:00", ivr.IVRnote.Text)
+        ' a note with two lines goes to the server as a new job, in one line
+        f.MyNoteNumber.Text = "0301112233"
+        f.NoteText.Text = "Miller" & vbCrLf & "after 14:00"
+        Klick(f.Note2IVR)
+        Assert.True(Ui.Warte(Function() s.Ausgabe.Contains("<050301112233;Agent Smith;Miller%10after 14:00") And f.CFCNT.Text = "1"))
     End Sub
 
     <Fact>

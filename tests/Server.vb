@@ -1,25 +1,29 @@
 ' Test helper: the stand-in queue server (stubs/QueueServer, built with the tests) run with mono on a
-' free 127.0.0.1 port with stubs/QueueServer/example-data.txt. Tippe types a line on its console
-' (the telephone system); Ausgabe is what it printed (it echoes every client line as "<line").
+' free 127.0.0.1 port (and a second one as master server) with stubs/QueueServer/example-data.txt.
+' Tippe types a line on its console (the telephone system); Ausgabe is what it printed (it echoes
+' every client line as "<line").
 Public Class Server
     Implements IDisposable
 
-    Public ReadOnly Port As Integer
+    Public ReadOnly Port, MPort As Integer
     Private p As Process
     Private ReadOnly aus As New Text.StringBuilder
 
     Public Sub New()
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0), m As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         l.Start()
+        m.Start()
         Port = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        MPort = CType(m.LocalEndpoint, Net.IPEndPoint).Port
         l.Stop()
+        m.Stop()
         Start()
     End Sub
 
     ' Starts the server and waits for its "READY" line.
     Public Sub Start()
         Dim ordner = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/QueueServer")) & "/"
-        Dim si As New ProcessStartInfo("mono", """" & ordner & "bin/Debug/net48/QueueServer.exe"" " & Port &
+        Dim si As New ProcessStartInfo("mono", """" & ordner & "bin/Debug/net48/QueueServer.exe"" " & Port & " " & MPort &
             " --data """ & ordner & "example-data.txt"" --dir """ & Path.Combine(Path.GetTempPath(), "telbeZa-srv-" & Port) & """") With {
             .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True}
         p = Process.Start(si)

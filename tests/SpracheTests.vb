@@ -26,5 +26,6 @@ Public Class SpracheTests
         Waehle("English")
         Assert.Equal(0, f.MeineSrache)
         Assert.Equal({"Setup", "IDLE", "agents", "Wartezeit"}, {f.Setup.Text, f.LD3.Text, Ui.F.DashBoard.DAG.Text, f.Label15.Text})
+        Assert.Equal("MO TU WE TH FR SA SU", String.Join(" ", Ui.F.DashBoard.WocheML.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)))
     End Sub
 End Class

@@ -20,13 +20,14 @@ Public Class StartTests
             .CN.Text = "Agent 7"
             .iSSPort.Text = "8123"
             .NoteLab.Checked = True
+            .MSwapDD.Checked = True
             .CAS.PerformClick()
         End With
         Assert.False(Ui.F.Konfig.Visible)
         Dim f = Neustart()
         Assert.Equal("Agent 7", Ui.F.Konfig.CN.Text)
         Assert.Equal("8123", Ui.F.Konfig.iSSPort.Text)
-        Assert.True(Ui.F.Konfig.NoteLab.Checked)
+        Assert.True(Ui.F.Konfig.NoteLab.Checked And Ui.F.Konfig.MSwapDD.Checked)
         Assert.True(f.myNotesON)
     End Sub
 
@@ -54,13 +55,13 @@ Public Class StartTests
         Dim f = Neustart()
         f.Shownote()
         f.MyNoteNumber.Text = "030 1234"
-        f.NoteText.Text = "ruft zurueck"
+        f.NoteText.Text = "ruft zurueck" & vbCrLf & "ab 14 Uhr"
         f.NoteSave.PerformClick()
         Assert.True(File.Exists(f.NotePath & "0301234.txt"))
         Assert.Equal("", f.NoteText.Text)
         f.NoteBox.SelectedItem = "0301234"
         f.ReadNote()
-        Assert.Equal("ruft zurueck", f.NoteText.Text)
+        Assert.Equal({"ruft zurueck", "ab 14 Uhr"}, f.NoteText.Lines)
     End Sub
 
     <Fact>

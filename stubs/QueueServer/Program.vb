@@ -14,9 +14,8 @@
 ' CR LF. CN = the agent name (Konfig.CN); it is the agent's "name" in the data file.
 ' Server→client lines: chars 1-2 code, chars 3-6 a tag, payload from char 7, fields split on ';'.
 ' Queue 1 / queue 2 are the first two queues of the data file (MQueue / SQueue of the client).
-' On the master port everything is seen from the other side: queue 1 and queue 2 are swapped
-' (00INIT, Q1/Q2 in 21AGNT, 30WQ1_/31WQ2_, 32WQL1/33WQL2, 40ME__). Codes 10/12 both mean sign in,
-' 11/13 both sign out, of the queue named after "&#", on either port.
+' The master port answers with the same lines as the main port (one state plays both servers).
+' Codes 10/12 both mean sign in, 11/13 both sign out, of the queue named after "&#", on either port.
 '
 ' --- client → server ---
 ' <CN>%23<IP><UID>        handshake main link   → FULL. The connection belongs to agent CN.
@@ -33,7 +32,8 @@
 '                           ok: 21AGNT (all), 40ME__ (to <name>'s connections), 30WQ1_, 31WQ2_,
 '                               85SUPV (all)
 '                           refused (unknown agent or queue, phone unregistered reg=0):
-'                               19FAIL<echo of the whole line> to the sender
+'                               19FAIL<echo of the whole line> to <name>'s connections (unknown
+'                               agent: to the sender)
 ' 14<ss><CN>              extend CN's running wrap-up by ss seconds → 40ME__, 21AGNT
 ' 15<CN>                  end CN's wrap-up (state IDLE)           → 40ME__, 21AGNT
 ' 08<CN>&#<dest>          call forwarding of CN to dest on  → 08CFU_ to the sender
@@ -106,8 +106,9 @@
 ' 32WQL1<pos>;<number>;<wait mm:ss>          per waiting caller, e.g. 32WQL11;0301234567;00:35
 ' 33WQL2 …                       the same for queue 2
 ' 40ME__<Q1 IN|OUT>;<Q2 IN|OUT>;<wrapSec>;<noAnsw 0|1>;<AbStatus>
-'          own agent: signed in/out, wrap-up seconds left (0 = none), 1 = the last call offered
-'          rang unanswered (console "noanswer"; cleared by the next sign-in to queue 1)
+'          own agent: signed in/out, wrap-up seconds left (0 = none; sent every second while in
+'          wrap-up), 1 = the last call offered rang unanswered (console "noanswer"; cleared by the
+'          next sign-in to queue 1)
 ' 41CALL<number[##dtmf]>;<IN|OUT|OUTB>      own agent's call (ringing or talking);
 ' 41CALL;                                   call ended
 ' 40STAT<upSec>;<clients>;<tcpErr>;<standby 0|1>;<repErr>;<startup dd.MM.yyyy HH:mm>
@@ -130,7 +131,8 @@
 ' 60JOB_                         no job
 ' 61JOBS<stack>;<inWork>         free jobs, jobs held by agents → CFCNT, AGcnt
 ' 70RCNT<n>                      missed calls, rows 1..n (n ≤ 20, newest first); then
-' 70RREC<i>;<name>;<M/d/yy h.mm AM|PM>;<wait mm:ss>;<nr>;<number>   → MisC(i,1..5);
+' 70RREC<i>;<name>;<d/M/yy H.mm>;<wait mm:ss>;<nr>;<number>   → MisC(i,1..5); the date day
+'          first (Konfig "Swap DD/MM" off), e.g. 7/3/24 17.21
 '          nr = extension of the agent who called back, empty = not yet
 ' 70END_                         end of the list
 ' 85SUPV<n>;<queue>;<waiting>;<peakWaiting>;<maxWaitSec>;<total>;<answered>;<pctAnswered>;
@@ -283,7 +285,8 @@ Public Module Program
                 Tageswechsel()
                 For Each a In Agents.Where(Function(x) x.State = "wrapup")
                     a.Wrap -= 1
-                    If a.Wrap <= 0 Then Setz(a, "IDLE") : AnAgent(a, AddressOf Ich) : Push(a)
+                    If a.Wrap <= 0 Then Setz(a, "IDLE") : Push(a)
+                    AnAgent(a, AddressOf Ich)
                 Next
                 Pruefen()
                 If n Mod 10 = 0 Then Alle(Function(c) J(WQ1(c), WQ2(c), If(Waiting.Count > 0, Liste(c), ""), "99PING"))
@@ -300,7 +303,7 @@ Public Module Program
             Case "99" : Send(c, Voll(c))
             Case "04" : Send(c, Auffr(c))
             Case "01"
-                Dim q = QN(c, 1)
+                Dim q = QN(1)
                 Send(c, J(If(Val(Mid(s, 11, 2)) <> Missed.Count, MList(), ""), If(Val(Mid(s, 13, 2)) <> Logged(q) OrElse Val(Mid(s, 15, 2)) <> Idle(q), WQ1(c), "")))
             Case "02"
                 If a IsNot Nothing Then a.AbStatus = Mid(s, 3) : Send(c, Ich(c))

@@ -53,9 +53,8 @@ Public Module State
     Function J(ParamArray x() As String) As String
         Return String.Join(vbCrLf, x.Where(Function(y) y <> ""))
     End Function
-    Function QN(c As Conn, k As Integer) As String ' queue k (1|2) as this connection sees it
-        Dim i = If(c.Master, 2 - k, k - 1)
-        Return If(i < Queues.Count, Queues(i), "")
+    Function QN(k As Integer) As String ' queue k (1|2): the first two queues of the data file
+        Return If(k <= Queues.Count, Queues(k - 1), "")
     End Function
     Function Ag(n As String) As Agt
         n = n.Trim()
@@ -92,14 +91,14 @@ Public Module State
 
     ' ---- lines (see the protocol) ----
     Function Init(c As Conn) As String
-        Dim q1 = QN(c, 1), q2 = QN(c, 2)
+        Dim q1 = QN(1), q2 = QN(2)
         Return "00INIT" & If(q2 <> "", 1, 0) & ";" & q1 & ";" & q2 & ";" & Lab(q1) & ";" & Lab(q2) & ";" & If(c.Ag Is Nothing, "", c.Ag.AbStatus) & ";127.0.0.1"
     End Function
     Function Lab(q As String) As String
         Return If(q = "", "", Labels(Queues.IndexOf(q)))
     End Function
     Function AgZ(c As Conn, a As Agt) As String
-        Return "21AGNT" & (Agents.IndexOf(a) + 1) & ";" & a.Ext & ";" & a.Name & ";" & YN(a.Qs.Contains(QN(c, 1))) & ";" & YN(a.Qs.Contains(QN(c, 2))) & ";" &
+        Return "21AGNT" & (Agents.IndexOf(a) + 1) & ";" & a.Ext & ";" & a.Name & ";" & YN(a.Qs.Contains(QN(1))) & ";" & YN(a.Qs.Contains(QN(2))) & ";" &
             If(a.Reg, a.State, "DEREG!") & ";" & a.Active & ";" & a.Partner & ";" & If(a.Pres = "available", a.Pres, a.Pres & " (" & a.PresT.ToString("HH:mm") & ")") & ";" &
             CInt(Int((Now - a.Seit).TotalMinutes)) & ";" & If(a.Reg, 1, 0)
     End Function
@@ -107,17 +106,17 @@ Public Module State
         Return J("20ACNT" & Agents.Count, J(Agents.Select(Function(a) AgZ(c, a)).ToArray()))
     End Function
     Function WQ1(c As Conn) As String
-        Dim q = QN(c, 1), st = QSt(q), n = st(1) + st(2)
+        Dim q = QN(1), st = QSt(q), n = st(1) + st(2)
         Return "30WQ1_" & String.Join(";", InQ(q).Count, MaxW(q), st(2), Logged(q), Idle(q), Alarm, st(0), st(1), Logged(q) - Idle(q), If(n > 0, Math.Round(st(4) / n), 0), st(3))
     End Function
     Function WQ2(c As Conn) As String
-        Dim q = QN(c, 2)
+        Dim q = QN(2)
         Return "31WQ2_" & String.Join(";", InQ(q).Count, Logged(q), q, MaxW(q), Idle(q))
     End Function
     Function Liste(c As Conn) As String
         Dim r = ""
         For k = 1 To 2
-            Dim t = If(k = 1, "32WQL1", "33WQL2"), l = InQ(QN(c, k))
+            Dim t = If(k = 1, "32WQL1", "33WQL2"), l = InQ(QN(k))
             r = J(r, t, J(l.Select(Function(w, i) t & (i + 1) & ";" & w.Number & ";" & MS(Secs(w.Arr))).ToArray()))
         Next
         Return r
@@ -125,7 +124,7 @@ Public Module State
     Function Ich(c As Conn) As String
         Dim a = c.Ag
         If a Is Nothing Then Return ""
-        Return "40ME__" & If(a.Qs.Contains(QN(c, 1)), "IN", "OUT") & ";" & If(a.Qs.Contains(QN(c, 2)), "IN", "OUT") & ";" & a.Wrap & ";" & If(a.NoAnsw, 1, 0) & ";" & a.AbStatus
+        Return "40ME__" & If(a.Qs.Contains(QN(1)), "IN", "OUT") & ";" & If(a.Qs.Contains(QN(2)), "IN", "OUT") & ";" & a.Wrap & ";" & If(a.NoAnsw, 1, 0) & ";" & a.AbStatus
     End Function
     Function Anruf(c As Conn) As String
         Return "41CALL" & c.Ag.Partner & ";" & c.Ag.Typ
@@ -138,7 +137,7 @@ Public Module State
         Return "60JOB_" & String.Join(";", x.Id, x.Id.ToString("0000"), x.Dat.ToString("dd.MM.yyyy HH:mm"), x.Number, x.Number2, x.Name, x.Note)
     End Function
     Function MList() As String
-        Return J("70RCNT" & Missed.Count, J(Missed.Select(Function(m, i) "70RREC" & String.Join(";", i + 1, m.Name, m.Zeit.ToString("M/d/yy h.mm tt", Inv), MS(m.Wait), m.Nr, m.Number)).ToArray()), "70END_")
+        Return J("70RCNT" & Missed.Count, J(Missed.Select(Function(m, i) "70RREC" & String.Join(";", i + 1, m.Name, m.Zeit.ToString("d/M/yy H.mm", Inv), MS(m.Wait), m.Nr, m.Number)).ToArray()), "70END_")
     End Function
     Function Supv() As String
         Dim r = ""
@@ -254,7 +253,8 @@ Public Module State
     End Function
     Sub Melden(c As Conn, s As String)
         Dim p = Split(Mid(s, 3), "&#"), a = Ag(p(0)), q = If(p.Length > 1, Queue(p(1)), Nothing)
-        If a Is Nothing OrElse q Is Nothing OrElse Not a.Reg Then RepErr += 1 : Send(c, "19FAIL" & s) : Exit Sub
+        If a Is Nothing Then RepErr += 1 : Send(c, "19FAIL" & s) : Exit Sub
+        If q Is Nothing OrElse Not a.Reg Then RepErr += 1 : AnAgent(a, Function(x) "19FAIL" & s) : Exit Sub
         If s.StartsWith("10") OrElse s.StartsWith("12") Then
             If Not a.Qs.Contains(q) Then a.Qs.Add(q)
             If q = Queues(0) Then a.NoAnsw = False : a.Active = 0
