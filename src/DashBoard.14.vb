@@ -131,6 +131,8 @@ Partial Public Class DashBoard
             DCAPB.Value = Math.Min(Anrufe, DCAPB.Maximum)
             DCAthov.Visible = Anrufe > DCAPB.Maximum
             DCAab.Visible = Val(f(2)) > 0
+            AHxxxx.Text = Val(f(6)).ToString("000000")
+            AH07yyyy.Text = Val(f(2)).ToString("00000")
             DWTca.Text = f(1)
             DWTPB.Value = Math.Min(Warte, DWTPB.Maximum)
             DWTthov.Visible = Warte > DWTPB.Maximum

@@ -26,6 +26,7 @@ Partial Public Class Form1
             NurSetup = True
             setup_speichern()
         End If
+        If Konfig.SpeedPath.Text <> "" Then My.Computer.FileSystem.CreateDirectory(Konfig.SpeedPath.Text)
         sIVRlesen()
         PosLesen(Me, "telbeZaPos.txt")
         BrailleAnzeigen()

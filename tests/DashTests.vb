@@ -49,8 +49,14 @@ Public Class DashTests
         Assert.Equal("2", d.AgLog.Text)
         Assert.Equal("4", d.DAGmax.Text)
         Assert.Equal("2", d.DAGl.Text)
+        Assert.Equal({"000003", "00000"}, {d.AHxxxx.Text, d.AH07yyyy.Text})
         s.Tippe("answer 201")
-        Assert.True(Ui.Warte(Function() d.DCAca.Text = "2" And d.DAGp.Text = "1" And d.DAGca.Text = "1" And Not d.DCAthov.Visible))
+        s.Tippe("hangup 0303333333")
+        Assert.True(Ui.Warte(Function() d.DCAca.Text = "1" And d.DAGca.Text = "1" And Not d.DCAthov.Visible And d.AH07yyyy.Text = "00001"))
+        ' talking is not wrap-up; the end of the call is
+        Assert.Equal("0", d.DAGp.Text)
+        s.Tippe("end 201")
+        Assert.True(Ui.Warte(Function() d.DAGp.Text = "1" And d.DAGca.Text = "1"))
     End Sub
 
     <Fact>
@@ -64,9 +70,9 @@ Public Class DashTests
         s.Tippe("call Sales 0303333333")
         Assert.True(Ui.Warte(Function() d.Jobtimer.Enabled And d.OUTmessage.Text = "" And Not Ui.F.Form1.LinkBusy))
         d.Statistics.PerformClick()
-        Assert.True(Geladen(d, "3"))
-        ' the caller still waiting is neither answered nor missed
-        Assert.Equal({"1", "1", "33%"}, {d.PB1beantw.Text, d.PB1missed.Text, d.PB1beP.Text})
+        Assert.True(Geladen(d, "2"))
+        ' the caller still waiting is neither offered, answered nor missed: the chart's answered too
+        Assert.Equal({"1", "1", "50%", "1.0"}, {d.PB1beantw.Text, d.PB1missed.Text, d.PB1beP.Text, d.GespAN.Text})
         d.Job2.PerformClick()
         Assert.Equal(d.Job2.Tag, d.Tab2Beschr.Text)
         Assert.Equal("1", d.xDurchschn.Text)

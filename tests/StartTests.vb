@@ -66,10 +66,11 @@ Public Class StartTests
 
     <Fact>
     Public Sub Kurzwahltaste_wird_angelegt_gespeichert_und_wieder_gezeigt()
+        ' the default speed-dial folder, in the application-data folder (here one of its own)
         Dim p = Ui.NeuerOrdner()
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", p & "cfg")
         Dim f = Neustart()
         Ui.F.Konfig.CN.Text = "Agent 7"
-        Ui.F.Konfig.SpeedPath.Text = p
         Ui.Menue("Speed")
         With Ui.F.BCconf
             Assert.True(.Visible)
@@ -80,7 +81,7 @@ Public Class StartTests
             .AddItemBut.PerformClick()
             .GoKonfig.PerformClick()
         End With
-        Assert.Contains("1;Zentrale;zen;;0301234;;;;Agent 7", File.ReadAllText(p & "telbeZa_SD_Agent 7.txt"))
+        Assert.Contains("1;Zentrale;zen;;0301234;;;;Agent 7", File.ReadAllText(p & "cfg/pelvovo/telbeZa/telbeZa_SD_Agent 7.txt"))
         Ui.Menue("Speed")
         Assert.False(Ui.F.BCconf.Visible)
         Ui.F.m_BCconf = Nothing

@@ -99,7 +99,7 @@
 ' 30WQ1_<calls>;<maxWaitSec>;<abandoned>;<logged>;<idle>;<alarm>;<offered>;<answered>;<busy>;
 '        <avgWaitSec>;<peakCalls>            queue 1: waiting now, longest wait now, missed today,
 '          agents signed in, of those IDLE, alarm 0 none|1 warning|2 alarm (highest of the three
-'          thresholds), offered today, answered today, signed-in agents not IDLE, average wait of
+'          thresholds), offered today, answered today, signed-in agents in wrap-up, average wait of
 '          today's answered+missed callers, most callers waiting at once today
 ' 31WQ2_<calls>;<logged>;<name>;<maxWaitSec>;<idle>     queue 2 (all 0 and empty name if none)
 ' 32WQL1                         (empty payload) clears the queue-1 waiting list; then one line
@@ -122,6 +122,8 @@
 '        <agents>;<transferred>;<waitPeak>;<waitAvg>;<thrExceeded>;<outgoing>;<ivrJobs>;
 '        <missedWaitSum>          one quarter hour (mm 0|15|30|45), 17 fields, seconds for times.
 '          Field 0 is "50"+yymmdd, so Mid(field 0, 7, 2) = day. agents = most signed in to queue 1.
+'          offered = answered + missed: a caller counts in the quarter it leaves the queue in
+'          (answered or missed), not when it arrives; a caller still waiting is not in it.
 '          waitSum/waitPeak/waitAvg over callers answered or missed in that quarter.
 '          e.g. 50240307;4;10;15;12;2;10;0;420;5;1;95;35;0;3;0;60
 '          (the day files hold exactly these lines)

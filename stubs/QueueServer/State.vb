@@ -107,7 +107,7 @@ Public Module State
     End Function
     Function WQ1(c As Conn) As String
         Dim q = QN(1), st = QSt(q), n = st(1) + st(2)
-        Return "30WQ1_" & String.Join(";", InQ(q).Count, MaxW(q), st(2), Logged(q), Idle(q), Alarm, st(0), st(1), Logged(q) - Idle(q), If(n > 0, Math.Round(st(4) / n), 0), st(3))
+        Return "30WQ1_" & String.Join(";", InQ(q).Count, MaxW(q), st(2), Logged(q), Idle(q), Alarm, st(0), st(1), Agents.Where(Function(a) a.Qs.Contains(q) AndAlso a.State = "wrapup").Count(), If(n > 0, Math.Round(st(4) / n), 0), st(3))
     End Function
     Function WQ2(c As Conn) As String
         Dim q = QN(2)
@@ -178,7 +178,7 @@ Public Module State
         If q Is Nothing OrElse num = "" Then Return "ERR call <queue> <number> [name]"
         Waiting.Add(New Caller With {.Number = num, .Name = name, .Queue = q})
         Dim st = QSt(q)
-        st(0) += 1 : st(3) = Math.Max(st(3), InQ(q).Count) : Quart(4, 1)
+        st(0) += 1 : st(3) = Math.Max(st(3), InQ(q).Count)
         Push(Nothing, True)
         Return "OK " & num & " waits in " & q
     End Function
@@ -194,7 +194,7 @@ Public Module State
         If w Is Nothing OrElse a.State = "busy" Then Return "ERR no call for " & a.Ext
         Waiting.Remove(w) : a.Ring = Nothing : Setz(a, "busy", w.Number, "IN") : a.CallQ = w.Queue : a.Active += 1
         Dim s = Secs(w.Arr), st = QSt(w.Queue)
-        st(1) += 1 : st(4) += s : Quart(6, 1) : Warte(s)
+        st(1) += 1 : st(4) += s : Quart(4, 1) : Quart(6, 1) : Warte(s)
         AnAgent(a, Function(c) J(Anruf(c), Ich(c))) : Push(a, True)
         Return "OK " & a.Ext & " talks to " & w.Number
     End Function
@@ -238,7 +238,7 @@ Public Module State
         Dim s = Secs(w.Arr), st = QSt(w.Queue)
         Missed.Insert(0, New MCall With {.Name = If(w.Name <> "", w.Name, w.Queue), .Number = w.Number, .Nr = "", .Zeit = w.Arr, .Wait = s})
         If Missed.Count > 20 Then Missed.RemoveAt(20)
-        st(2) += 1 : st(4) += s : Quart(5, 1) : Quart(16, s) : Warte(s)
+        st(2) += 1 : st(4) += s : Quart(4, 1) : Quart(5, 1) : Quart(16, s) : Warte(s)
         Alle(Function(c) MList()) : Push(b, True)
         Return "OK missed call " & num
     End Function
