@@ -194,7 +194,7 @@ Public Module State
         If w Is Nothing OrElse a.State = "busy" Then Return "ERR no call for " & a.Ext
         Waiting.Remove(w) : a.Ring = Nothing : Setz(a, "busy", w.Number, "IN") : a.CallQ = w.Queue : a.Active += 1
         Dim s = Secs(w.Arr), st = QSt(w.Queue)
-        st(1) += 1 : st(4) += s : Quart(4, 1) : Quart(6, 1) : Warte(s)
+        st(1) += 1 : st(4) += s : Quart(6, 1) : Warte(s)
         AnAgent(a, Function(c) J(Anruf(c), Ich(c))) : Push(a, True)
         Return "OK " & a.Ext & " talks to " & w.Number
     End Function
@@ -238,7 +238,7 @@ Public Module State
         Dim s = Secs(w.Arr), st = QSt(w.Queue)
         Missed.Insert(0, New MCall With {.Name = If(w.Name <> "", w.Name, w.Queue), .Number = w.Number, .Nr = "", .Zeit = w.Arr, .Wait = s})
         If Missed.Count > 20 Then Missed.RemoveAt(20)
-        st(2) += 1 : st(4) += s : Quart(4, 1) : Quart(5, 1) : Quart(16, s) : Warte(s)
+        st(2) += 1 : st(4) += s : Quart(5, 1) : Quart(16, s) : Warte(s)
         Alle(Function(c) MList()) : Push(b, True)
         Return "OK missed call " & num
     End Function

@@ -16,9 +16,9 @@ Public Module Stats
     Sub Quart(i As Integer, v As Double)
         Cur()(i) += v
     End Sub
-    Sub Warte(s As Integer) ' after fields 5/6 were counted
+    Sub Warte(s As Integer) ' a caller left the queue (after fields 5/6 were counted): offered, wait
         Dim f = Cur()
-        f(8) += s : f(11) = Math.Max(f(11), s) : f(12) = Math.Round(f(8) / Math.Max(1, f(5) + f(6)))
+        f(4) += 1 : f(8) += s : f(11) = Math.Max(f(11), s) : f(12) = Math.Round(f(8) / Math.Max(1, f(5) + f(6)))
     End Sub
     Sub Tageswechsel()
         If Today = Heut Then Exit Sub
