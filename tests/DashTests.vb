@@ -71,8 +71,9 @@ Public Class DashTests
         Assert.True(Ui.Warte(Function() d.Jobtimer.Enabled And d.OUTmessage.Text = "" And Not Ui.F.Form1.LinkBusy))
         d.Statistics.PerformClick()
         Assert.True(Geladen(d, "2"))
-        ' the caller still waiting is neither offered, answered nor missed: the chart's answered too
-        Assert.Equal({"1", "1", "50%", "1.0"}, {d.PB1beantw.Text, d.PB1missed.Text, d.PB1beP.Text, d.GespAN.Text})
+        ' the caller still waiting is neither offered, answered nor missed, so the chart's answered
+        ' (offered - missed) is the answered count (the chart's averages cover 07-19 h only)
+        Assert.Equal({"1", "1", "50%"}, {d.PB1beantw.Text, d.PB1missed.Text, d.PB1beP.Text})
         d.Job2.PerformClick()
         Assert.Equal(d.Job2.Tag, d.Tab2Beschr.Text)
         Assert.Equal("1", d.xDurchschn.Text)
