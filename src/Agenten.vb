@@ -198,5 +198,5 @@ On Error Resume Next    'fehlerausgang doubleclick mause bei leeren zeilen
         ListView1.Height = 200
     End Sub
 
-    Private Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Int32) As Int32
+    Private Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Int32) As Int16
 End Class
