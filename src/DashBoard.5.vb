@@ -488,7 +488,7 @@ Partial Public Class DashBoard
 
         OUTmessage.Text = "50"
         StatDatum.Text = HeuteDatum.Text
-        SP1Wochentag.Text = WeekdayName(Weekday(CDate(StatDatum.Text), FirstDayOfWeek.Monday), False, FirstDayOfWeek.System)
+        SP1Wochentag.Text = WeekdayName(Weekday(DateSerial(Mid(StatDatum.Text, 7, 4), Mid(StatDatum.Text, 4, 2), Mid(StatDatum.Text, 1, 2)), FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday)
         Header.Text = LTrim(RTrim(SP1Wochentag.Text)) + " " + StatDatum.Text
         ' Hours are padded to two digits, e.g. "8" and "17" give "08:00-17:00" in the header.
         Von.Text = Val(Von.Text).ToString("00")
