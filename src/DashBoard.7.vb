@@ -3,6 +3,9 @@ Partial Public Class DashBoard
 
 
     Sub Zeichne(ByVal NurClear As Boolean)
+        Dim Pic1 As Graphics = Nothing
+        Dim Pic2 As Graphics = Nothing
+        Dim Pen1 As Drawing.Pen = Nothing
         Try
             '' Bei Wochen- oder Monatswert wird hier so lange für die Akkumulation durchlaufen ..
 
@@ -11,9 +14,6 @@ Partial Public Class DashBoard
             Dim xy As Integer
             Dim zax As Integer
             Dim Abstand As Integer
-            Dim Pic1 As Graphics
-            Dim Pic2 As Graphics
-            Dim Pen1 As Drawing.Pen
             Dim maxArry As Integer
             Dim xGespAnr As Integer
             Dim xGespMin As Long
@@ -73,16 +73,14 @@ Partial Public Class DashBoard
                 End If
 
                 For zax = 1 To Tage
-                    Dim Testday As String
+                    Dim Testday As Date
 
                     If Monat = True Then
                         If NOwe.Checked Then
-                            Testday = zax.ToString("00") & "/" & Fmonat.Text & "/" & Fjahr.Text
+                            Testday = DateSerial(Fjahr.Text, Fmonat.Text, zax)
                             ' Weekday with FirstDayOfWeek.Sunday returns 1 for Sunday and 7 for
-                            ' Saturday, so Sunday + 6 matches Saturday. The date text is built as
-                            ' day/month/year and parsed by CDate, so the result depends on the
-                            ' current culture's date order.
-                            If Weekday(CDate(Testday), FirstDayOfWeek.Sunday) = FirstDayOfWeek.Sunday Or Weekday(CDate(Testday), FirstDayOfWeek.Sunday) = FirstDayOfWeek.Sunday + 6 Then
+                            ' Saturday, so Sunday + 6 matches Saturday.
+                            If Weekday(Testday, FirstDayOfWeek.Sunday) = FirstDayOfWeek.Sunday Or Weekday(Testday, FirstDayOfWeek.Sunday) = FirstDayOfWeek.Sunday + 6 Then
                                 For xy = 0 To 19
                                     ' Weekend days are zeroed in QuarterWeek itself, layer 0,
                                     ' columns 0 to 19, so the source data stays changed after this
@@ -128,12 +126,12 @@ Partial Public Class DashBoard
                 Form1.QuarterPointer = 7
 
 
-                ' Week bars sit at 4 + v * 60 for v = 1 to 8. Month bars sit at v * 15 for each
+                ' Week bars sit at 4 + v * 60 for each of the Tage days. Month bars sit at v * 15 for each
                 ' day, so day 31 is at 465 px, inside the 483 px area.
                 If Monat = False Then
                     Pen1.Width = 48
                     zax = 4
-                    xy = 8
+                    xy = Tage
                     x = 0
                     Abstand = 60
                     PB1_Label.Text = WocheML
@@ -742,6 +740,16 @@ Partial Public Class DashBoard
                         Job4.BackColor = Color.DimGray
                         Job5.BackColor = Color.DimGray
                         Job6.BackColor = Color.DimGray
+                        Job7.BackColor = Color.Orange '''
+                        Job8.BackColor = Color.DimGray
+                    Case 8
+                        Job0.BackColor = Color.DimGray
+                        Job1.BackColor = Color.DimGray
+                        Job2.BackColor = Color.DimGray
+                        Job3.BackColor = Color.DimGray
+                        Job4.BackColor = Color.DimGray
+                        Job5.BackColor = Color.DimGray
+                        Job6.BackColor = Color.DimGray
                         Job7.BackColor = Color.DimGray
                         Job8.BackColor = Color.Orange '''
                 End Select
@@ -775,8 +783,8 @@ Partial Public Class DashBoard
                     Pic2.DrawLine(Pen1, zax, 0, zax, 2)       'Trenner Halbe-Std
                     For v = 4 To xy Step 4
 
-                        Pic1.DrawLine(Pen1, zax + (v * 10), 200, zax + (v * 10), 195)       'Trenner 1 Std weiter
-                        Pic2.DrawLine(Pen1, zax + (v * 10), 0, zax + (v * 10), 2)
+                        Pic1.DrawLine(Pen1, zax + (v * Abstand), 200, zax + (v * Abstand), 195)       'Trenner 1 Std weiter
+                        Pic2.DrawLine(Pen1, zax + (v * Abstand), 0, zax + (v * Abstand), 2)
 
                     Next
                 End If
@@ -796,6 +804,10 @@ Partial Public Class DashBoard
             PrintLine(99, Now() & " Error:" & Str(Err.Number) & " <in Display> ")
             FileClose(99)
 
+        Finally
+            If Pen1 IsNot Nothing Then Pen1.Dispose()
+            If Pic1 IsNot Nothing Then Pic1.Dispose()
+            If Pic2 IsNot Nothing Then Pic2.Dispose()
         End Try
 
     End Sub
@@ -807,7 +819,7 @@ Partial Public Class DashBoard
         If Monat Then
             Zeit = v.ToString("00") & "/" & Fmonat.Text
         ElseIf Woche Then
-            Zeit = If(v <= 7, WeekdayName(v, True, FirstDayOfWeek.Monday), "")     ' Balken 8 bleibt leer
+            Zeit = WeekdayName(v, True, FirstDayOfWeek.Monday)
         Else
             Zeit = ((x + v) \ 4).ToString("00") & ":" & (((x + v) Mod 4) * 15).ToString("00")     ' Zeile = Stunde * 4 + Viertel
         End If
