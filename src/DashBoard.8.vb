@@ -339,7 +339,7 @@ Partial Public Class DashBoard
 
             ' Weekday with Monday as first day gives 1 for Monday up to 7 for Sunday, so the loop
             ' below steps back weektag-1 days to reach the Monday.
-            Dim weektag As Integer = Weekday(StatDatum.Text, FirstDayOfWeek.Monday)
+            Dim weektag As Integer = Weekday(DateSerial(Fjahr.Text, Fmonat.Text, Ftag.Text), FirstDayOfWeek.Monday)
             ' StatDatum.Text is read by position as dd?mm?yyyy: day at 1-2, month at 4-5, year at
             ' 7-10.
             Dim Tag As Integer = Val(Mid(StatDatum.Text, 1, 2))
@@ -436,7 +436,7 @@ Partial Public Class DashBoard
     End Sub
 
     Sub WochenMail()
-        ' Any error while loading or mailing is swallowed without a log entry.
+        ' Any error while loading or mailing is written to the event log.
         Try
             ' The report date is yesterday, except on day 1, where today is kept because day 0
             ' does not exist; month and year are always the current ones.
@@ -450,7 +450,9 @@ Partial Public Class DashBoard
             WocheDarstellen()
             eText()
         Catch ex As Exception
-
+            FileOpen(99, Form1.Pfad + "telbeZas_Event_Log.txt", OpenMode.Append, OpenAccess.ReadWrite)
+            PrintLine(99, Now & " Error:" & Str(Err.Number) & " <in Weekly mail> ")
+            FileClose(99)
         End Try
     End Sub
     ''' <summary>
