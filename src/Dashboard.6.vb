@@ -25,7 +25,7 @@ Partial Public Class DashBoard
             Fmonat.Text = Val(Fmonat.Text).ToString("00")
             Fjahr.Text = Val(Fjahr.Text).ToString("0000")
             StatDatum.Text = Ftag.Text & "/" & Fmonat.Text & "/" & Fjahr.Text
-            SP1Wochentag.Text = WeekdayName(Weekday(StatDatum.Text, FirstDayOfWeek.Monday))
+            SP1Wochentag.Text = WeekdayName(Weekday(DateSerial(Fjahr.Text, Fmonat.Text, Ftag.Text), FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday)
 
             SP1Monat.Text = MonthName(Val(Fmonat.Text))
         Catch ex As Exception
