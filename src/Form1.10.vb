@@ -416,13 +416,13 @@ Partial Public Class Form1
             AgentStart()
             If Konfig.Docking.Checked Then
                 DockMyWin()
-                Agents.Checked = True
             End If
+            Agents.Checked = True
         Else
             If Agenten.Location.X <> -32000 Then
                 agenten_schreiben()
-                Agents.Checked = False
             End If
+            Agents.Checked = False
             Agenten.Visible = False
         End If
 
