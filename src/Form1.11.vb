@@ -69,7 +69,7 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub NoteBox_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NoteBox.Click
-        If NoteBox.SelectedItem = 0 Then
+        If NoteBox.SelectedItem Is Nothing OrElse (IsNumeric(NoteBox.SelectedItem) AndAlso NoteBox.SelectedItem = 0) Then
             NoteText.Text = ""
             MyNoteNumber.Text = ""
             Exit Sub
@@ -101,6 +101,7 @@ Partial Public Class Form1
             FileClose(12)
         Catch ex As Exception
             FileClose(12)
+            NoteText.Text = ""
             FileOpen(99, Pfad & "telbeZas_Event_Log.txt", OpenMode.Append)
             PrintLine(99, Now & " Error:" & Str(Err.Number) & " <in Readnote>")
             FileClose(99)
