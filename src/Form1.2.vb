@@ -26,6 +26,7 @@ Partial Public Class Form1
     Public Sub PlayText2(myText As String) 'besondere Subroutine
 
         Try
+            RemoveHandler synth.SpeakCompleted, AddressOf SpeakComplete
             AddHandler synth.SpeakCompleted, New EventHandler(Of SpeakCompletedEventArgs)(AddressOf SpeakComplete)
 
             synth.SetOutputToDefaultAudioDevice()
@@ -109,10 +110,9 @@ Partial Public Class Form1
             ' "Hello world" give i = 6, so only the 6 new characters after mySP are spoken.
             i = Len(BrText) - Len(Textcopy)
             Select Case i
-                Case 0
-                    Exit Sub
-                ' The line got shorter, so the whole new line is spoken and mySP moves to its end.
-                Case Is < 0
+                ' The line got shorter or kept its length, so the whole new line is spoken and mySP
+                ' moves to its end.
+                Case Is <= 0
                     Textcopy = BrText
                     DeltaText = BrText
                     mySP = Len(BrText)
