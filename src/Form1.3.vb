@@ -75,7 +75,7 @@ Partial Public Class Form1
             End If
         End If
         Dim myn As String = h.ToString("00")
-        h = CInt(x - h * 60)
+        h = CInt(x Mod 60)
         myn = myn & ":" & h.ToString("00")
         gzahler = myn
     End Function
