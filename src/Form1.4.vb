@@ -5,9 +5,9 @@ Partial Public Class Form1
     Public Sub AnzahlAgentGeaendert()
         Try
             If HideUR = False Then
-                ' When all agents are shown, the flag is set when the stored count equals the
+                ' When all agents are shown, the flag is set when the stored count differs from the
                 ' number of list rows.
-                If AgentCNT = Agenten.ListView1.Items.Count Then
+                If AgentCNT <> Agenten.ListView1.Items.Count Then
                     SichtbareAgenten = AgentCNT
                     AgenCNTchange = True
                     Exit Sub
@@ -175,7 +175,7 @@ Partial Public Class Form1
                 Next
                 If right = True Then
                     it += 1
-                    If it > 10000 Then right = True
+                    If it > 10000 Then right = False
                 End If
             Loop While right = True
             ' myPBX starten
@@ -265,7 +265,7 @@ Partial Public Class Form1
             Do
                 right = False
                 erl = 7
-                For i = 1 To RRx
+                For i = 1 To RRx - 1
                     If RR(i) < RR(i + 1) Then
                         RR(21) = RR(i)
                         RR(i) = RR(i + 1)
@@ -281,7 +281,7 @@ Partial Public Class Form1
             Do
                 right = False
                 erl = 8
-                For i = 1 To RRx
+                For i = 1 To RRx - 1
                     If RR(i) = RR(i + 1) Then
                         If RR(i).Hour < RR(i + 1).Hour Then
                             RR(21) = RR(i)
