@@ -41,6 +41,7 @@ Partial Public Class Form1
             FileClose(99)
             ' A new TcpClient is created for every attempt, so a client closed by an earlier
             ' failure is never reused.
+            If client IsNot Nothing Then client.Close()
             client = New TcpClient
             client.Connect(Konfig.iSSIPadr.Text, Val(Konfig.iSSPort.Text))
             If client.Connected Then
@@ -242,9 +243,10 @@ Partial Public Class Form1
                     Mclient.Close()
                     MWarschonmal = False
                     FileOpen(99, Pfad & "telbeZas_Event_Log.txt", OpenMode.Append, OpenAccess.ReadWrite)
-                    ' This logs Threadcnt, the main-server counter, not MThreadcnt.
-                    PrintLine(99, Now & " Warning:" & Str(Err.Number) & " <Master server not reached - try with new Thread" & Str(Threadcnt) & ">")
+                    PrintLine(99, Now & " Warning:" & Str(Err.Number) & " <Master server not reached - try with new Thread" & Str(MThreadcnt) & ">")
                     FileClose(99)
+                Else
+                    Mclient.Close()
                 End If
             End If
             MLinkOK = False
@@ -270,7 +272,7 @@ Partial Public Class Form1
                 LinkOK = False
                 LinkRetry = 0
                 ListenErr = True
-                ServerStat.BackColor = Color.Red
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(AddressOf SetServerStatRed))
                 FirstStart = True
                 FileOpen(99, Pfad & "telbeZas_Event_Log.txt", OpenMode.Append, OpenAccess.ReadWrite)
                 PrintLine(99, Now & " Warning:" & Str(Err.Number) & " <error in Listen Server>")
@@ -288,7 +290,7 @@ Partial Public Class Form1
                 MLinkOK = False
                 MLInkRetry = 0
                 ListenErr = True
-                ServerStat.BackColor = Color.Red
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(AddressOf SetServerStatRed))
                 MFirststart = True
                 FileOpen(99, Pfad & "telbeZas_Event_Log.txt", OpenMode.Append, OpenAccess.ReadWrite)
                 PrintLine(99, Now & " Warning:" & Str(Err.Number) & " <error in Listen Master Server>")
@@ -314,6 +316,9 @@ Partial Public Class Form1
     End Sub
     Private Sub MAddItem(ByVal m As String)
         MArbeitsbuffer.Items.Add(m)
+    End Sub
+    Private Sub SetServerStatRed()
+        ServerStat.BackColor = Color.Red
     End Sub
     ''' <summary>
     ''' Send errors are logged and turn into link-down flags, and nothing is thrown to the caller. A
