@@ -453,7 +453,7 @@ Partial Public Class Form1
 
                 IVR.Location = New Point(SeiteX, SeiteY)
             Else
-                Me.StartPosition = FormStartPosition.WindowsDefaultLocation
+                IVR.StartPosition = FormStartPosition.WindowsDefaultLocation
             End If
 
             IVR.Show()
