@@ -168,7 +168,7 @@ Partial Public Class Form1
     ''' Six entries, indexes 0..5.
     ''' </summary>
     Public MCIFields(5) As String
-    Public Declare Function GetAsyncKeyState Lib "user32" Alias "GetAsyncKeyState" (ByVal vKey As Long) As Short
+    Public Declare Function GetAsyncKeyState Lib "user32" Alias "GetAsyncKeyState" (ByVal vKey As Integer) As Short
     ''' <summary>
     ''' GetAsyncKeyState sets the high bit while the key is down and the low bit if it was pressed
     ''' since the last call. Both bits give &amp;H8001, which as a signed Short is -32767. A key
