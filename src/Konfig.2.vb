@@ -104,7 +104,7 @@ Partial Public Class Konfig
         Else
             mK = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\pelvovo\telbeZa\"
         End If
-        Shell("Explorer " & mK, vbNormalFocus)
+        Shell("Explorer """ & mK & """", vbNormalFocus)
     End Sub
 
     Private Sub iQM_Server_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles iQM_Server.CheckedChanged
