@@ -5,6 +5,7 @@ Public Class SWQQview
         ' Errors are skipped, so a double-click with no focused item raises nothing here.
         On Error Resume Next
         Dim lvItem As ListViewItem = DirectCast(sender, ListView).FocusedItem
+        If lvItem Is Nothing Then Exit Sub
         Dim selIndex As Integer = lvItem.Index
         Dim RDdoc As String
 
