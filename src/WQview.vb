@@ -13,6 +13,7 @@ Public Class WQview
         ' Errors are skipped, so a double-click with no focused item raises nothing here.
         On Error Resume Next
         Dim lvItem As ListViewItem = DirectCast(sender, ListView).FocusedItem
+        If lvItem Is Nothing Then Exit Sub
         Dim selIndex As Integer = lvItem.Index
         Dim RDdoc As String
 
@@ -48,7 +49,6 @@ Public Class WQview
     End Sub
     Private Sub SLswitch_Click(sender As Object, e As EventArgs) Handles SLswitch.Click
         Dim topPos, leftPos As Integer
-        Dim scr As Screen
         Try
             ' 268 is the narrow width, so a narrow window is widened and any other is narrowed.
             If Me.Width = 268 Then
@@ -59,9 +59,6 @@ Public Class WQview
             ' A height over 268 means docked, so the window is docked again after the width
             ' change.
             If Me.Height > 268 Then
-                ' With a single monitor AllScreens(1) throws, and the Catch ends the handler
-                ' before docking and refocusing.
-                scr = Screen.AllScreens(1)
                 If Screen.PrimaryScreen.WorkingArea.Contains(Me.Location) Then
                     leftPos = Screen.PrimaryScreen.WorkingArea.Width
                     topPos = Screen.PrimaryScreen.WorkingArea.Height
@@ -85,7 +82,6 @@ Public Class WQview
     End Sub
     Private Sub Minimize_Click(sender As Object, e As EventArgs) Handles Minimize.Click
         Dim topPos, leftPos As Integer
-        Dim scr As Screen
         Try
             ' Over 280 high counts as docked: undock beside Form1 at its height, with the 184
             ' list.
@@ -94,7 +90,6 @@ Public Class WQview
                 Me.Location = New Point(Form1.Location.X + Form1.Width, Form1.Location.Y)
                 WQ1.Height = 184
             Else
-                scr = Screen.AllScreens(1)
                 If Screen.PrimaryScreen.WorkingArea.Contains(Me.Location) Then
                     leftPos = Screen.PrimaryScreen.WorkingArea.Width
                     topPos = Screen.PrimaryScreen.WorkingArea.Height
