@@ -101,6 +101,8 @@ Public Class DashTests
         d.NOwe.Checked = True
         d.ButWeek.PerformClick()
         Assert.True(Geladen(d, "10"))
+        ' one bar a working day: Saturday's of the week before is not drawn again
+        Assert.Equal(5, d.CBval1.Items.Count)
         d.ButMonth.PerformClick()
         Assert.True(Geladen(d, "10"))
         Assert.Equal(31, d.CBval1.Items.Count)

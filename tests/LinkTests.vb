@@ -58,6 +58,7 @@ Public Class LinkTests
     Public Sub Agentenliste_zeigt_Zustand_Doppelklick_waehlt_und_meldet_an()
         Dim f = Start()
         Klick(f.LAG02)
+        Assert.True(f.Agents.Checked)
         Dim lv = Ui.F.Agenten.ListView1
         Assert.True(Ui.Warte(Function() lv.Items.Count = 4))
         ' Carl Dorn (203): not in Sales, in lunch since a moment
@@ -147,9 +148,16 @@ Public Class LinkTests
         Assert.Equal("0301234567", wq.Items(0).SubItems(1).Text)
         ' the designers' transparent text colour is drawn opaque in both lists
         Assert.Equal({Drawing.Color.White.ToArgb(), Drawing.Color.White.ToArgb()}, {wq.ForeColor.ToArgb(), Ui.F.SWQQview.WQ2.ForeColor.ToArgb()})
+        ' docked on the one screen there is
+        Klick(Ui.F.WQview.Minimize)
+        Assert.Equal(Screen.PrimaryScreen.WorkingArea.Height, Ui.F.WQview.Height)
         wq.FocusedItem = wq.Items(0)
         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(wq, {EventArgs.Empty})
         Assert.True(Ui.Warte(Function() f.FerneRN.Text = "0301234567" And wq.Items.Count = 0 And f.LCW01.Text = "0"))
+        ' a double-click on the empty list takes no caller
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(wq, {EventArgs.Empty})
+        Ui.Pump(500)
+        Assert.Single(Split(s.Ausgabe, "<75RR").Skip(1))
     End Sub
 
     <Fact>
