@@ -294,4 +294,7 @@ Partial Class Konfig
     Friend WithEvents GroupBox26 As Windows.Forms.GroupBox
     Friend WithEvents AutoMailS As Windows.Forms.CheckBox
     Friend WithEvents MailStat As System.Windows.Forms.CheckBox
+
+    Public WithEvents iSSPort As System.Windows.Forms.TextBox
+    Public WithEvents MiSSPort As System.Windows.Forms.TextBox
 End Class
