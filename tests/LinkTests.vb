@@ -1,4 +1,4 @@
-' The server link (Timer1 and the line handling in Form1.14.vb) against the stand-in queue server,
+' The server link (Timer1 and the line handling in Form1.ServerLines.vb) against the stand-in queue server,
 ' with the program started as "Agent Smith" (ext 201, in Sales and Support of example-data.txt).
 Public Class LinkTests
     Implements IDisposable
