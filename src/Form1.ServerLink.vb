@@ -272,7 +272,7 @@ Partial Public Class Form1
                 LinkOK = False
                 LinkRetry = 0
                 ListenErr = True
-                Me.Invoke(New System.Windows.Forms.MethodInvoker(AddressOf SetServerStatRed))
+                Me.Invoke(New MethodInvoker(AddressOf SetServerStatRed))
                 FirstStart = True
                 FileOpen(99, Pfad & "telbeZas_Event_Log.txt", OpenMode.Append, OpenAccess.ReadWrite)
                 PrintLine(99, Now & " Warning:" & Str(Err.Number) & " <error in Listen Server>")
@@ -290,7 +290,7 @@ Partial Public Class Form1
                 MLinkOK = False
                 MLInkRetry = 0
                 ListenErr = True
-                Me.Invoke(New System.Windows.Forms.MethodInvoker(AddressOf SetServerStatRed))
+                Me.Invoke(New MethodInvoker(AddressOf SetServerStatRed))
                 MFirststart = True
                 FileOpen(99, Pfad & "telbeZas_Event_Log.txt", OpenMode.Append, OpenAccess.ReadWrite)
                 PrintLine(99, Now & " Warning:" & Str(Err.Number) & " <error in Listen Master Server>")
