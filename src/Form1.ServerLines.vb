@@ -15,11 +15,6 @@ Partial Public Class Form1
             LinkRetry += 1
             If LinkRetry > 10 Then
                 LinkRetry = 0
-                ' Listen ended on a read error: the dead connection is closed first.
-                If ListenErr Then
-                    ListenErr = False
-                    client.Close()
-                End If
                 Try
                     If My.Computer.Network.Ping(Konfig.iSSIPadr.Text, 500) Then ServerConnect()
                 Catch ex As Exception
