@@ -1661,6 +1661,11 @@ Partial Public Class Form1
         Konfig.Sample_pres.ForeColor = presColor
         groupColor = Color.FromArgb(group_forecolor)
         Konfig.Sample_group.ForeColor = groupColor
+        ' A stored idle background is shown in the preview and taken by the agent list below.
+        If idle_BGD <> "" Then
+            idleBGD = Color.FromArgb(idle_BGD)
+            Konfig.Idle_BGD.BackColor = idleBGD
+        End If
 
         ' Dark mode takes the Dark box's back colour; otherwise the list uses idleBGD.
         If ColorAgent = True Then

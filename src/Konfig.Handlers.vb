@@ -178,8 +178,8 @@ Partial Public Class Konfig
     End Sub
 
     ''' <summary>
-    ''' typ 1 to 5 select idle, busy, ring, presence and group. Any other value matches no case and
-    ''' no dialog is shown. Form1 is updated only when the dialog returns OK, so Cancel keeps the
+    ''' typ 1 to 5 select idle, busy, ring, presence and group, 0 the idle background (the preview's
+    ''' back colour). Any other value matches no case and no dialog is shown. Form1 is updated only when the dialog returns OK, so Cancel keeps the
     ''' old colour.
     ''' </summary>
     Public Sub SetColours(ByVal typ As Integer)
@@ -188,6 +188,12 @@ Partial Public Class Konfig
         cd.AllowFullOpen = True
 
         Select Case typ
+            Case 0
+                cd.Color = Idle_BGD.BackColor
+                If cd.ShowDialog() = DialogResult.OK Then
+                    Idle_BGD.BackColor = cd.Color
+                    Form1.idle_BGD = Idle_BGD.BackColor.ToArgb
+                End If
             Case 1
                 cd.Color = Sample_idle.ForeColor
                 If cd.ShowDialog() = DialogResult.OK Then

@@ -16,11 +16,25 @@ Public Class StartTests
     Public Sub Einstellungen_aus_Konfig_sind_nach_Neustart_da()
         Ui.NeuerOrdner()
         Neustart()
+        ' a click on the preview's background opens the colour dialog; a base colour and OK
+        Dim wahl As New Timer With {.Interval = 300}
+        AddHandler wahl.Tick, Sub()
+                                  wahl.Stop()
+                                  Dim d = Application.OpenForms(Application.OpenForms.Count - 1)
+                                  Dim farben = d.Controls.Cast(Of Control).First(Function(c) c.GetType().Name = "BaseColorControl")
+                                  GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(farben.Controls(40), {EventArgs.Empty})
+                                  d.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+                              End Sub
+        wahl.Start()
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ui.F.Konfig.Idle_BGD, {EventArgs.Empty})
+        Dim hintergrund = Ui.F.Konfig.Idle_BGD.BackColor
+        Assert.NotEqual(Drawing.SystemColors.Control, hintergrund)
         With Ui.F.Konfig
             .CN.Text = "Agent 7"
             .iSSPort.Text = "8123"
             .NoteLab.Checked = True
             .MSwapDD.Checked = True
+            .ColorAgent.Checked = True
             .CAS.PerformClick()
         End With
         Assert.False(Ui.F.Konfig.Visible)
@@ -29,6 +43,7 @@ Public Class StartTests
         Assert.Equal("8123", Ui.F.Konfig.iSSPort.Text)
         Assert.True(Ui.F.Konfig.NoteLab.Checked And Ui.F.Konfig.MSwapDD.Checked)
         Assert.True(f.myNotesON)
+        Assert.Equal({hintergrund.ToArgb(), hintergrund.ToArgb()}, {Ui.F.Konfig.Idle_BGD.BackColor.ToArgb(), Ui.F.Agenten.ListView1.BackColor.ToArgb()})
     End Sub
 
     <Fact>
