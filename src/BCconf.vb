@@ -115,7 +115,7 @@ Public Class BCconf
             If NumKeys < 1 Then NumKeys = 1
             If NumProLines < 1 Then NumProLines = 1
             If Screen.AllScreens(0).Primary Then
-                Komparator = 1
+                Komparator = Math.Min(1, Screen.AllScreens.Length - 1)
             Else
                 Komparator = 0
                 With Screen.AllScreens(1)

@@ -59,7 +59,7 @@ Public Class WQview
             ' A height over 268 means docked, so the window is docked again after the width
             ' change.
             If Me.Height > 268 Then
-                If Screen.PrimaryScreen.WorkingArea.Contains(Me.Location) Then
+                If Screen.PrimaryScreen.WorkingArea.Contains(Me.Location) Or Screen.AllScreens.Length = 1 Then
                     leftPos = Screen.PrimaryScreen.WorkingArea.Width
                     topPos = Screen.PrimaryScreen.WorkingArea.Height
                 Else
@@ -90,7 +90,7 @@ Public Class WQview
                 Me.Location = New Point(Form1.Location.X + Form1.Width, Form1.Location.Y)
                 WQ1.Height = 184
             Else
-                If Screen.PrimaryScreen.WorkingArea.Contains(Me.Location) Then
+                If Screen.PrimaryScreen.WorkingArea.Contains(Me.Location) Or Screen.AllScreens.Length = 1 Then
                     leftPos = Screen.PrimaryScreen.WorkingArea.Width
                     topPos = Screen.PrimaryScreen.WorkingArea.Height
                 Else

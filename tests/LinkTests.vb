@@ -148,7 +148,11 @@ Public Class LinkTests
         Assert.Equal("0301234567", wq.Items(0).SubItems(1).Text)
         ' the designers' transparent text colour is drawn opaque in both lists
         Assert.Equal({Drawing.Color.White.ToArgb(), Drawing.Color.White.ToArgb()}, {wq.ForeColor.ToArgb(), Ui.F.SWQQview.WQ2.ForeColor.ToArgb()})
-        ' docked on the one screen there is
+        ' docked on the one screen there is, also when dragged partly off it
+        Klick(Ui.F.WQview.Minimize)
+        Assert.Equal(Screen.PrimaryScreen.WorkingArea.Height, Ui.F.WQview.Height)
+        Klick(Ui.F.WQview.Minimize)
+        Ui.F.WQview.Location = New Drawing.Point(-40, -40)
         Klick(Ui.F.WQview.Minimize)
         Assert.Equal(Screen.PrimaryScreen.WorkingArea.Height, Ui.F.WQview.Height)
         wq.FocusedItem = wq.Items(0)

@@ -104,6 +104,10 @@ Public Class StartTests
         Dim taste = Ui.F.BCconf.Controls("ZT1")
         Assert.Equal("ZEN", taste.Text)
         Assert.Equal("0301234", taste.Tag)
+        ' dragged partly off the one screen, the keys are built again
+        Ui.F.BCconf.Location = New Drawing.Point(-40, -40)
+        Ui.F.BCconf.NeuAufbauen()
+        Assert.NotNull(Ui.F.BCconf.Controls("ZT1"))
     End Sub
 
     <Fact>
