@@ -180,7 +180,7 @@ Partial Public Class Form1
             Loop While right = True
             ' myPBX starten
             myPBXstart = Konfig.pmyPBX.Text & "\mypbx.exe  /user " & Replace(Konfig.CN.Text, " ", "%20") &
-            " /password " & Replace(Konfig.CN.Text, " ", "%20/pipe myPipeiQM%20")
+            " /password " & Replace(Konfig.PhonePW.Text, " ", "%20") & " /pipe myPipeiQM"
             ' Wait is False, so Shell returns as soon as the client has started.
             Shell(myPBXstart, AppWinStyle.MinimizedFocus, False)
 

@@ -6,11 +6,11 @@ Public Class LinkTests
     Private ReadOnly s As New Server()
 
     ' Starts the program on a fresh folder with a settings file for the stand-in; extra attributes
-    ' for the elements Comunications, Aktivity, Layout and SndWQ.
-    Private Function Start(Optional aktivity As String = "", Optional layout As String = "", Optional sndwq As String = "", Optional comm As String = "") As telbeZa.Form1
+    ' for the elements Comunications, Aktivity, Layout, SndWQ and Louncher.
+    Private Function Start(Optional aktivity As String = "", Optional layout As String = "", Optional sndwq As String = "", Optional comm As String = "", Optional louncher As String = "") As telbeZa.Form1
         Dim p = Ui.NeuerOrdner()
         File.WriteAllText(p & "telbeZas_Setup.xml", "<Setup><Comunications CN=""Agent Smith"" ServerTCPIP=""127.0.0.1"" ServerPort=""" & s.Port &
-            """ LogOther=""ON"" " & comm & " /><Aktivity " & aktivity & " /><Layout " & layout & " /><SndWQ " & sndwq & " /></Setup>")
+            """ LogOther=""ON"" " & comm & " /><Aktivity " & aktivity & " /><Layout " & layout & " /><SndWQ " & sndwq & " /><Louncher " & louncher & " /></Setup>")
         Ui.Neu()
         Ui.F.Form1.Show()
         Assert.True(Ui.Warte(Function() Ui.F.Form1.ANameisInList And Ui.F.Form1.AgntStat.Text = "IN", 15000))
@@ -32,7 +32,13 @@ Public Class LinkTests
 
     <Fact>
     Public Sub Verbindet_und_verbindet_nach_Serverneustart_wieder()
-        Dim f = Start()
+        ' the softphone, started on connect, here a script that keeps its arguments
+        Dim pbx = Ui.NeuerOrdner()
+        File.WriteAllText(pbx & "mypbx.exe", "#!/bin/sh" & vbLf & "echo ""$@"" > """ & pbx & "args.txt""" & vbLf)
+        Process.Start("chmod", "+x """ & pbx & "mypbx.exe""").WaitForExit()
+        Dim f = Start(aktivity:="LouchemyPBX=""ON"" pmyPBX=""" & pbx.TrimEnd("/"c) & """", louncher:="PhonePW=""geheim""")
+        Assert.True(Ui.Warte(Function() File.Exists(pbx & "args.txt")))
+        Assert.Equal("/user Agent%20Smith /password geheim /pipe myPipeiQM", File.ReadAllText(pbx & "args.txt").Trim())
         Assert.Equal("Sales", f.MQueue)
         Assert.Equal("Support", f.SQueue)
         Assert.True(f.SWQexist)
