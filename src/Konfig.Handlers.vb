@@ -179,8 +179,8 @@ Partial Public Class Konfig
 
     ''' <summary>
     ''' typ 1 to 5 select idle, busy, ring, presence and group, 0 the idle background (the preview's
-    ''' back colour). Any other value matches no case and no dialog is shown. Form1 is updated only when the dialog returns OK, so Cancel keeps the
-    ''' old colour.
+    ''' back colour). Any other value matches no case and no dialog is shown. Form1 is updated only
+    ''' when the dialog returns OK, so Cancel keeps the old colour.
     ''' </summary>
     Public Sub SetColours(ByVal typ As Integer)
         Dim cd As New ColorDialog()
